@@ -1,0 +1,61 @@
+Partial Class frmDFU
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents cmdZeitfenster As System.Windows.Forms.Button
+    Public WithEvents _cboBaud_0 As System.Windows.Forms.ComboBox
+    Public WithEvents _txtdummyBaud_0 As System.Windows.Forms.TextBox
+    Public WithEvents _lblBaudrate_0 As System.Windows.Forms.Label
+    Public WithEvents _lblProtokoll_0 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents frmSchnittstelle As System.Windows.Forms.GroupBox
+    Public WithEvents _COMTab_TabPage0 As System.Windows.Forms.TabPage
+    Public WithEvents txtDurchleitModus As System.Windows.Forms.TextBox
+    Public WithEvents txtExtGerätePW As System.Windows.Forms.TextBox
+    Public WithEvents txtExtGeräteAdr As System.Windows.Forms.TextBox
+    Public WithEvents _chkDurchleitModus_3 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkDurchleitModus_2 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkDurchleitModus_1 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkDurchleitModus_0 As System.Windows.Forms.CheckBox
+    Public WithEvents lblExtGerätePasswort As System.Windows.Forms.Label
+    Public WithEvents lblExtGeräteadr As System.Windows.Forms.Label
+    Public WithEvents frmDurchleitung As System.Windows.Forms.GroupBox
+    Public WithEvents chkRS485 As System.Windows.Forms.CheckBox
+    Public WithEvents chkDurchleitung As System.Windows.Forms.CheckBox
+    Public WithEvents _cboBaud_1 As System.Windows.Forms.ComboBox
+    Public WithEvents _txtdummyBaud_1 As System.Windows.Forms.TextBox
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents _lblBaudrate_1 As System.Windows.Forms.Label
+    Public WithEvents frmSchnittstelle2 As System.Windows.Forms.GroupBox
+    Public WithEvents _COMTab_TabPage1 As System.Windows.Forms.TabPage
+    Public WithEvents _lblBaudrate_2 As System.Windows.Forms.Label
+    Public WithEvents _lblProtokoll_2 As System.Windows.Forms.Label
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Public WithEvents _cboProtokoll_2 As System.Windows.Forms.ComboBox
+    Public WithEvents _cboBaud_2 As System.Windows.Forms.ComboBox
+    Public WithEvents _txtdummyBaud_2 As System.Windows.Forms.TextBox
+    Public WithEvents _COMTab_TabPage2 As System.Windows.Forms.TabPage
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents Label22 As System.Windows.Forms.Label
+    Public WithEvents txtzahaa As System.Windows.Forms.TextBox
+    Public WithEvents txtzahab As System.Windows.Forms.TextBox
+    Public WithEvents txtDSfGPassword As System.Windows.Forms.TextBox
+    Public WithEvents txtDFUInstanz As System.Windows.Forms.TextBox
+    Public WithEvents txtzahe As System.Windows.Forms.TextBox
+    Public WithEvents txtzahd As System.Windows.Forms.TextBox
+    Public WithEvents Label21 As System.Windows.Forms.Label
+    Public WithEvents frmHerst As System.Windows.Forms.GroupBox
+    Public WithEvents chkZAHF As System.Windows.Forms.CheckBox
+    Public WithEvents frmFreigabe As System.Windows.Forms.GroupBox
+    Public WithEvents txtUmwerterinstanz As System.Windows.Forms.TextBox
+    Public WithEvents txtzahb As System.Windows.Forms.TextBox
+    Public WithEvents _COMTab_TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents COMTab As System.Windows.Forms.TabControl
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+#End Region
+End Class
