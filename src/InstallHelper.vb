@@ -6,10 +6,10 @@ Imports System.IO
 Imports System.Security.AccessControl
 Imports System.Security.Principal
 
-Imports VALSARIXSetup.PathUtils
-Imports VALSARIXSetup.IniFileUtils
-Imports VALSARIXSetup.RegistryUtils
-Imports VALSARIXSetup.MyLogging
+Imports BraveDor.PathUtils
+Imports BraveDor.IniFileUtils
+Imports BraveDor.RegistryUtils
+Imports BraveDor.MyLogging
 
 Imports Microsoft.Win32
 

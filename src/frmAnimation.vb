@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-
+Imports BraveDor.MyHelper
 
 Friend Class frmAnimation
 	Inherits System.Windows.Forms.Form

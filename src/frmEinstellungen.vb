@@ -2,6 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports BraveDor.MyHelper
+Imports BraveDor.MyLogging
 
 Friend Class frmEinstellungen
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Imports ES_Reporting.ESS.General.ControlPaints
+Imports BraveDor.MyHelper
 Imports ES_Reporting.ESS.General
 
 Friend Class frmIECCom
@@ -139,7 +139,7 @@ Friend Class frmIECCom
                     ' B, C and D select 1200, 2400 and 4800 baud; any other character leaves
                     ' Baudrate at 0.
                     If TDSModul.Baudrate = "300" Then
-                        Select Case Mid(txtSave.Text, InStr(txtSave.Text, "/VALSARIX") + 4, 1)
+                        Select Case Mid(txtSave.Text, InStr(txtSave.Text, "/VALSARIX") + 9, 1)
                             Case "B"
                                 Baudrate = 1200
                             Case "C"

@@ -1,5 +1,6 @@
 Imports VB = Microsoft.VisualBasic
 Imports System.ComponentModel
+Imports BraveDor.MyHelper
 
 Friend Class frmLatestValues
     Inherits System.Windows.Forms.Form

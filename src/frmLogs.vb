@@ -456,9 +456,9 @@ Partial Friend Class frmLogs
         MeasurePlace = Mid(frmIECCom.ReceiveBuf, posHex, pos_ende - posHex)
         Me.txtMeasurePlace.Text = MeasurePlace
 
-        ' The device type is the three characters after the five-character identification prefix
-        ' of the reply.
-        sGerTypTelegramm = Mid(frmIECCom.ReceiveBuf, 6, 3)
+        ' The device type is the three characters after the identification prefix "/VALSARIX" and
+        ' the baud letter of the reply.
+        sGerTypTelegramm = Mid(frmIECCom.ReceiveBuf, 11, 3)
 
         On Error Resume Next
 

@@ -1702,26 +1702,7 @@ SkipRights:
             If IsNumeric(DelFormat) Then
                 If Len(mValue) <= CInt(DelFormat) Then
 
-                    If TypeOf mcontrol Is CheckBox Then
-                        Dim chkBox = CType(mcontrol, CheckBox)
-                        Dim checked As Boolean
-
-                        If Boolean.TryParse(mValue, checked) Then
-                            chkBox.Checked = checked
-                        ElseIf mValue = "1" Then
-                            chkBox.Checked = True
-                        ElseIf mValue = "0" Then
-                            chkBox.Checked = False
-                        Else
-                            mcontrol.Text = CStr(mValue)
-                        End If
-
-                        TDS.DEL(index).ChangedValue = mValue
-                    Else
-                        mcontrol.Text = CStr(mValue)
-                        TDS.DEL(index).ChangedValue = mcontrol.Text
-
-                    End If
+                    SetNewValue(index, mcontrol, mValue)
 
                 Else
                     mcontrol.BackColor = Color.Magenta

@@ -214,7 +214,7 @@ Module modSerSchnittstelle
 			' rate. B, C and D select 1200, 2400 and 4800 baud, the port is set back to 7E1 and
 			' Baudswitched is raised.
 			If FCom.FBaudRate = 300 And InStr(SchnittstellenText, "/VALSARIX") > 0 And InStr(SchnittstellenText, vbCrLf) > 0 Then
-				s1 = Mid(SchnittstellenText, InStr(SchnittstellenText, "/VALSARIX") + 4, 1)
+				s1 = Mid(SchnittstellenText, InStr(SchnittstellenText, "/VALSARIX") + 9, 1)
 				Select Case s1
 					Case "B"
 						FCom.FBaudRate = 1200
@@ -249,7 +249,7 @@ Module modSerSchnittstelle
 			End If
 			
 			If Not String.IsNullOrEmpty(sAnzeige) Then
-				frmAnimation.Antwort.Text = mGetPara(HidePassword(sAnzeige))
+				frmAnimation.Antwort.Text = mGetPara(HidePassword(sAnzeige), 1)
 			End If
 			' Any chunk longer than two characters restarts the response timer with the command's
 			' TimeoutMS, so the timeout counts from the last data, not from the request. The loop
@@ -293,7 +293,7 @@ Module modSerSchnittstelle
 		If InStr(1, TDSModul.Command(PosAktuell).Anfragetext, "" & vbNullChar & vbNullChar & "") Then
 			frmAnimation.Anfrage.Text = "00000000........"
 		Else
-			frmAnimation.Anfrage.Text = mGetPara(HidePassword(mstrSendString))
+			frmAnimation.Anfrage.Text = mGetPara(HidePassword(mstrSendString), 1)
 		End If
 		
 		If TDSModul.DebugMode Then
@@ -591,7 +591,7 @@ Error_open3:
 				bFlagNAK = False
 				
 				Dim sTmpCommand As String
-				sTmpCommand = mGetPara(TDSModul.Command(PosAktuell).Anfragetext)
+				sTmpCommand = mGetPara(TDSModul.Command(PosAktuell).Anfragetext, 1)
 				If TDSModul.window = "FRMMWSBEENDEN" And FilterEichPar(sTmpCommand) Then
 					'KM2 weist 48.!0 mit <nak> zurück, wenn die Geräteart+Fabriknummer nicht stimmt-  deshalb NextCommand
 					NextCommand()
@@ -778,8 +778,8 @@ Error_open3:
 	End Function
 	
 	''' <summary>
-	''' Returns the text from the sixth character of "/VALSARIX" up to "-V": "/VALSARIX050-V05"
-	''' gives "ELIA050". If either marker is missing, it returns "???".
+	''' Returns the text after "/VALSARIX" and its baud letter up to "-V": "/VALSARIXDTDS-V03.50"
+	''' gives "TDS". If either marker is missing, it returns "???".
 	''' </summary>
 	Public Function GerTyp(ByRef sSchnittAntw As String) As String
 		Dim p1, p2 As Integer
@@ -787,7 +787,7 @@ Error_open3:
 		p1 = InStr(sSchnittAntw, "/VALSARIX")
 		p2 = InStr(sSchnittAntw, "-V")
 		If p1 > 0 And p2 > 0 Then
-			GerTyp = Mid(sSchnittAntw, p1 + 5, p2 - p1 - 5)
+			GerTyp = Mid(sSchnittAntw, p1 + 10, p2 - p1 - 10)
 		Else
 			GerTyp = "???"
 		End If
@@ -842,8 +842,8 @@ Error_open3:
 		' before this reply. TypAlt and FirmwareAlt are then updated, so the same reply does not
 		' reload again.
 		If TDS.Typ <> TDS.TypAlt Then
-			' Takes the three characters after the leading slash of the identification.
-			TDS.Hersteller = Mid(sSchnittstellenAntwort, iP1 + 1, 3)
+			' Takes the maker's name after the leading slash of the identification.
+			TDS.Hersteller = Mid(sSchnittstellenAntwort, iP1 + 1, 8)
 			
 			TDS.TypAlt = TDS.Typ
 			TDS.FirmwareAlt = TDS.Firmware

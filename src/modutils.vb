@@ -101,7 +101,7 @@ Module modutils
                 ' Commands are counted from 1 up to PosAktuell - 1. If PosAktuell is 1 or less, no
                 ' result message appears. Each command with an evaluation gets its own message
                 ' box.
-                For i = 1 To PosAktuell - 1
+                For i = 1 To PosAktuell - 1S
                     If TDSModul.Command(i).Auswertung <> "" Then
                         If TDSModul.Command(i).Korrekt Then
                             MsgBox("Sonderbefehl '" & TDS.W2Command(CInt(TDSModul.W2Index)).sBeschreibungKurz & "' erfolgreich ausgeführt!", MsgBoxStyle.Information)

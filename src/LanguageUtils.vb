@@ -1,0 +1,22 @@
+''' <summary>
+''' Liefert die Texte der Oberfläche
+''' </summary>
+''' <remarks>Das Projekt enthält keine Übersetzungen: der deutsche Vorgabetext des Aufrufers ist der Text.</remarks>
+Public Class LanguageUtils
+
+    Private ReadOnly _bUseDefault As Boolean
+
+    Public Sub New(ByVal bUseDefault As Boolean)
+        _bUseDefault = bUseDefault
+    End Sub
+
+    ''' <summary>
+    ''' Text zur Text-Id (iId) in der Sprache der Oberfläche
+    ''' </summary>
+    ''' <param name="sDefault">deutscher Vorgabetext</param>
+    ''' <param name="sExtra">wird an den Text angehängt</param>
+    Public Function GetItem(ByVal iId As Integer, ByVal sDefault As String, ByVal sExtra As String) As String
+        Return sDefault & sExtra
+    End Function
+
+End Class

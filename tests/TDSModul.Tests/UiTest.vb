@@ -1,0 +1,67 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs test code on one UI thread and answers the program's message boxes, recording their texts.
+''' </summary>
+Public Module UiTest
+
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>
+    ''' Chooses the button to click from the message text and the button captions; Nothing clicks the first.
+    ''' </summary>
+    Public Answer As Func(Of String, String(), String) = Nothing
+
+    Private ReadOnly _lock As New Object
+
+    Public Sub Run(ByVal action As Action)
+        SyncLock _lock
+            Dim err As Exception = Nothing
+            Dim t As New Thread(Sub()
+                                    Dim tmr As New System.Windows.Forms.Timer With {.Interval = 100}
+                                    AddHandler tmr.Tick, AddressOf AnswerMessageBoxes
+                                    tmr.Start()
+                                    Try
+                                        action()
+                                    Catch ex As Exception
+                                        err = ex
+                                    Finally
+                                        tmr.Stop()
+                                    End Try
+                                End Sub)
+            t.SetApartmentState(ApartmentState.STA)
+            t.Start()
+            t.Join()
+            If err IsNot Nothing Then Throw New Exception(err.Message, err)
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Pumps messages until the condition holds or the time is up.
+    ''' </summary>
+    Public Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal ms As Integer = 20000) As Boolean
+        Dim sw = Stopwatch.StartNew
+        Do Until cond()
+            If sw.ElapsedMilliseconds > ms Then Return False
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+        Return True
+    End Function
+
+    Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If f.GetType.Name <> "MessageBoxForm" OrElse Not f.Visible Then Continue For
+            Dim fld = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim sText As String = If(fld Is Nothing, f.Text, CStr(fld.GetValue(f)))
+            Dim buttons = f.Controls.OfType(Of Button).ToList
+            Dim sChoice As String = If(Answer Is Nothing, Nothing, Answer(sText, buttons.Select(Function(b) b.Text).ToArray))
+            SyncLock Messages
+                Messages.Add(sText)
+            End SyncLock
+            Dim btn = If(buttons.FirstOrDefault(Function(b) b.Text = sChoice), buttons.FirstOrDefault)
+            If btn IsNot Nothing Then btn.PerformClick() Else f.Close()
+        Next
+    End Sub
+
+End Module
