@@ -4,6 +4,7 @@ Imports System.Threading
 Imports System.Runtime.InteropServices
 Imports System.ComponentModel
 Imports ES_Reporting
+Imports BraveDor.Kernel32
 
 Public Class ListViewUtils
 
@@ -424,9 +425,7 @@ End Class
 ''' this class.
 ''' </summary>
 Class TimeZoneInfo
-  ' Daten für GetTimeZoneInformation
-  Private Declare Function GetTimeZoneInformation Lib "kernel32" (ByRef _
-            lpTimeZoneInformation As TIME_ZONE_INFORMATION) As Integer
+  ' Daten für GetTimeZoneInformation (Kernel32)
   Private Const TIME_ZONE_ID_DAYLIGHT = 2
   ' Struktur TIME_ZONE_INFORMATION
   <StructLayout(LayoutKind.Sequential, CharSet:=CharSet.Unicode)> _

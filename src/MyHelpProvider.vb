@@ -15,7 +15,9 @@ Public Class MyHelpProvider
     ''' <param name="dwData">Context ID</param>
     ''' <returns>bei Erfolg > 0, bei fehler 0</returns>
     ''' <remarks></remarks>
-    Public Declare Function HtmlHelp Lib "hhctrl.ocx" Alias "HtmlHelpA" (ByVal hwndCaller As Integer, ByVal pszFile As String, ByVal uCommand As Integer, ByVal dwData As Integer) As Integer
+    Public Shared Function HtmlHelp(ByVal hwndCaller As Integer, ByVal pszFile As String, ByVal uCommand As Integer, ByVal dwData As Integer) As Integer
+        Return Hhctrl.HtmlHelp(hwndCaller, pszFile, uCommand, dwData)
+    End Function
 
     ''' <summary>
     ''' Hilfekonstanten

@@ -1,7 +1,6 @@
-Module modsystem
+Imports BraveDor.Kernel32
 
-    Private Declare Function GetUserDefaultLCID Lib "kernel32" () As Integer
-    Private Declare Function GetLocaleInfo Lib "kernel32" Alias "GetLocaleInfoA" (ByVal Locale As Integer, ByVal LCType As Integer, ByVal lpLCData As String, ByVal cchData As Integer) As Integer
+Module modsystem
 
     Public Enum LocaleStringConstants
         locCurrency = 20 'String, currency symbol

@@ -1,8 +1,10 @@
 ' Stand-in for the Windows Kernel32 functions the program calls (Windows DLLs cannot be had here).
 ' A managed replacement: real INI reading and writing (Windows-1252 text, sections and keys
-' without regard to case), the UTC clock and Sleep. It is the one INI backend of the program;
-' IniFileUtils reads and writes through it.
+' without regard to case), the UTC clock, Sleep, the user's locale settings and the local time
+' zone. It is the one INI backend of the program; IniFileUtils reads and writes through it.
+Imports System.Globalization
 Imports System.IO
+Imports System.Reflection
 Imports System.Text
 
 Public Class Kernel32
@@ -30,6 +32,66 @@ Public Class Kernel32
     Public Shared Sub Sleep(ByVal dwMilliseconds As Integer)
         Threading.Thread.Sleep(dwMilliseconds)
     End Sub
+
+    Public Shared Function GetUserDefaultLCID() As Integer
+        Return CultureInfo.CurrentCulture.LCID
+    End Function
+
+    ''' <summary>
+    ''' Writes the locale setting LCType of the locale into lpLCData (ended by a null character) and
+    ''' returns its length with the null character, 0 for an unknown setting.
+    ''' </summary>
+    Public Shared Function GetLocaleInfo(ByVal Locale As Integer, ByVal LCType As Integer, ByRef lpLCData As String, ByVal cchData As Integer) As Integer
+        Dim ci As New CultureInfo(Locale)
+        Dim sValue As String
+        Select Case LCType
+            Case 12 : sValue = ci.TextInfo.ListSeparator
+            Case 14 : sValue = ci.NumberFormat.NumberDecimalSeparator
+            Case 15 : sValue = ci.NumberFormat.NumberGroupSeparator
+            Case 20, 21 : sValue = ci.NumberFormat.CurrencySymbol
+            Case 22 : sValue = ci.NumberFormat.CurrencyDecimalSeparator
+            Case 23 : sValue = ci.NumberFormat.CurrencyGroupSeparator
+            Case 29 : sValue = ci.DateTimeFormat.DateSeparator
+            Case 30 : sValue = ci.DateTimeFormat.TimeSeparator
+            Case 80 : sValue = ci.NumberFormat.PositiveSign
+            Case 81 : sValue = ci.NumberFormat.NegativeSign
+            Case Else : Return 0
+        End Select
+        If sValue.Length + 1 > cchData Then Return 0
+        lpLCData = sValue & vbNullChar
+        Return sValue.Length + 1
+    End Function
+
+    ''' <summary>
+    ''' Fills a TIME_ZONE_INFORMATION (Bias, StandardBias, DaylightBias in minutes with UTC = local
+    ''' time + bias, the names and the change dates of this year) from the local time zone and
+    ''' returns 2 in daylight saving time, 1 in standard time and 0 where the zone has none.
+    ''' </summary>
+    Public Shared Function GetTimeZoneInformation(Of T As Structure)(ByRef lpTimeZoneInformation As T) As Integer
+        Dim tz As System.TimeZoneInfo = System.TimeZoneInfo.Local
+        Dim rule As System.TimeZoneInfo.AdjustmentRule = tz.GetAdjustmentRules().FirstOrDefault(Function(r) r.DateStart <= Now AndAlso r.DateEnd >= Now)
+        Dim tzi As Object = lpTimeZoneInformation
+        Dim SetField = Sub(o As Object, sName As String, value As Object) o.GetType.GetField(sName).SetValue(o, value)
+        SetField(tzi, "Bias", CInt(-tz.BaseUtcOffset.TotalMinutes))
+        SetField(tzi, "StandardBias", 0)
+        SetField(tzi, "StandardName", tz.StandardName)
+        SetField(tzi, "DaylightName", tz.DaylightName)
+        SetField(tzi, "DaylightBias", If(rule Is Nothing, 0, CInt(-rule.DaylightDelta.TotalMinutes)))
+        If rule IsNot Nothing Then
+            For Each pair In {New With {.Name = "DaylightDate", .Time = rule.DaylightTransitionStart}, New With {.Name = "StandardDate", .Time = rule.DaylightTransitionEnd}}
+                Dim st As Object = tzi.GetType.GetField(pair.Name).GetValue(tzi)
+                ' As Windows gives it: wYear 0, the month, the week of the month in wDay, the weekday and the hour.
+                SetField(st, "wMonth", CShort(pair.Time.Month))
+                SetField(st, "wDay", CShort(If(pair.Time.IsFixedDateRule, pair.Time.Day, pair.Time.Week)))
+                SetField(st, "wDayOfWeek", CShort(pair.Time.DayOfWeek))
+                SetField(st, "wHour", CShort(pair.Time.TimeOfDay.Hour))
+                SetField(tzi, pair.Name, st)
+            Next
+        End If
+        lpTimeZoneInformation = CType(tzi, T)
+        If rule Is Nothing Then Return 0
+        Return If(tz.IsDaylightSavingTime(Now), 2, 1)
+    End Function
 
     ''' <summary>
     ''' Copies the key's value (or the default) into lpReturnedString, cut to nSize - 1 characters,

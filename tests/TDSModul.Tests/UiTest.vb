@@ -49,6 +49,16 @@ Public Module UiTest
         Return True
     End Function
 
+    ''' <summary>
+    ''' A field or property of the program's objects that the tests read but the program keeps private.
+    ''' </summary>
+    Public Function Member(Of T)(ByVal target As Object, ByVal sName As String) As T
+        Const flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim p = target.GetType.GetProperty(sName, flags)
+        If p IsNot Nothing Then Return CType(p.GetValue(target), T)
+        Return CType(target.GetType.GetField(sName, flags).GetValue(target), T)
+    End Function
+
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             If f.GetType.Name <> "MessageBoxForm" OrElse Not f.Visible Then Continue For
