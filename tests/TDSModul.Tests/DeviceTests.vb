@@ -35,4 +35,76 @@ Public Class DeviceTests
         Assert.DoesNotContain(UiTest.Messages, Function(m) m.Contains("nicht akzeptiert") OrElse m.Contains("antwortet nicht"))
     End Sub
 
+    <Fact>
+    Public Sub DateTimeShowsTheDeviceClockAndWritesANewOne()
+        UiTest.Messages.Clear()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mDateTime_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Dim frm = BraveDor.My.MyProject.Forms.frmDateTime
+                           Assert.True(frm.Visible)
+                           Assert.Equal(ParamUtils.getDate(GetDelValue("zhaa"), "lang"), frm.txtGeraetZeit.Text)
+
+                           ' A new clock: 1 March 2030, 10:20:30 in MEZ (UTC + 1h) is 09:20:30 UTC.
+                           frm._dtpDatum_1.Value = New Date(2030, 3, 1)
+                           frm._dtpUhrzeit_1.Value = New Date(2030, 3, 1, 10, 20, 30)
+                           frm.cboZeitzone(1).SelectedIndex = 1
+                           DeviceSession.Invoke(frm, "cmdWrite_Click", Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Assert.StartsWith("30030109", GetDelValue("zhaa"))
+                           Assert.EndsWith("+01", GetDelValue("zhaa"))
+                       End Sub)
+        End Using
+        Assert.DoesNotContain(UiTest.Messages, Function(m) m.Contains("nicht akzeptiert") OrElse m.Contains("antwortet nicht"))
+    End Sub
+
+    <Fact>
+    Public Sub FreeTelegramShowsTheAnswerAndAWrongExpectationIsReported()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           modMain.TDSModul.MenuExperte = True
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.Sonderbefehle_Click(Nothing, EventArgs.Empty)
+                           Dim frm = BraveDor.My.MyProject.Forms.frmSonderbefehl
+                           frm.Check1.Checked = True
+                           frm.cmdSend.PerformClick()
+                           Assert.Contains("abc(123456)", frm.txtAntwort.Text)
+
+                           UiTest.Messages.Clear()
+                           frm.Check1.Checked = False
+                           frm.txtSonderbefehlAntwort.Text = "<06>"
+                           frm.erwartet2b.Text = "300"
+                           frm.cmdSend.PerformClick()
+                           Assert.Contains(UiTest.Messages, Function(m) m.Contains("antwortet nicht"))
+                           modMain.TDSModul.MenuExperte = False
+                       End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SystemCommandAsksForThePasswordAndRunsOnlyWithTheRightOne()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mnuSystembefehle_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Dim frm = BraveDor.My.MyProject.Forms.frmSonderCommand
+                           For Each sAnswer As String In {Nothing, "999999", "333333"}
+                               UiTest.Messages.Clear()
+                               UiTest.PasswordAnswer = sAnswer
+                               DeviceSession.Invoke(frm, "Command1_Click", Nothing, EventArgs.Empty)
+                               DeviceSession.WaitDone()
+                               Dim sExpected As String = If(sAnswer Is Nothing, "abgebrochen", If(sAnswer = "999999", "Passwort ist falsch", "erfolgreich ausgeführt"))
+                               Assert.Contains(UiTest.Messages, Function(m) m.Contains(sExpected))
+                           Next
+                           UiTest.PasswordAnswer = Nothing
+                       End Sub)
+        End Using
+    End Sub
+
 End Class

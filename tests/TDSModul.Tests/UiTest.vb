@@ -12,6 +12,11 @@ Public Module UiTest
     ''' </summary>
     Public Answer As Func(Of String, String(), String) = Nothing
 
+    ''' <summary>
+    ''' What is typed into the special-command password prompt (frmPW); Nothing cancels it.
+    ''' </summary>
+    Public PasswordAnswer As String = Nothing
+
     Private ReadOnly _lock As New Object
 
     Public Sub Run(ByVal action As Action)
@@ -61,6 +66,11 @@ Public Module UiTest
 
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If f.Name = "frmPW" AndAlso f.Visible Then
+                Dim pw = DirectCast(f, BraveDor.frmPW)
+                If PasswordAnswer Is Nothing Then pw.cmdCancel.PerformClick() Else pw.txtPasswort.Text = PasswordAnswer : pw.cmdOK.PerformClick()
+                Continue For
+            End If
             If f.GetType.Name <> "MessageBoxForm" OrElse Not f.Visible Then Continue For
             Dim fld = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Dim sText As String = If(fld Is Nothing, f.Text, CStr(fld.GetValue(f)))
