@@ -107,4 +107,47 @@ Public Class DeviceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub WrongPasswordGivesNoRightsAndTheWriteIsRefused()
+        UiTest.Messages.Clear()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("999999")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mReadAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           Assert.Equal("0", GetDelValue("adg"))
+                           Assert.False(GetRechte("PAR"))
+                           TDS.DEL(GetArrayNumber("zaa")).ChangedValue = "4712"
+                           mdi.mWriteAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           Assert.Equal("4711", GetDelValue("zaa"))
+                       End Sub)
+        End Using
+        Assert.Contains(UiTest.Messages, Function(m) m.Contains("Schreibkommando nicht akzeptiert"))
+    End Sub
+
+    <Fact>
+    Public Sub LogbookIsReadIntoTheListAndAColumnClickSortsIt()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mnuReadData_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Dim frm = BraveDor.My.MyProject.Forms.frmLogs
+                           frm.Tab1.SelectedIndex = 0
+                           frm.cmdReadLog.PerformClick()
+                           Dim lv = frm.lvLog_0
+                           Assert.Equal(2, lv.Items.Count)
+                           Dim Texts = Function() lv.Items.Cast(Of ListViewItem).Select(Function(it) it.SubItems(5).Text).ToArray
+                           DeviceSession.Invoke(frm, "ListViewColumnClick", lv, New ColumnClickEventArgs(1))
+                           Assert.Equal({";Netzspannung ausgefallen", ";Netzspannung wiedergekehrt"}.Select(Function(t) t.TrimStart(";"c)), Texts().Select(Function(t) t.TrimStart(";"c)))
+                           DeviceSession.Invoke(frm, "ListViewColumnClick", lv, New ColumnClickEventArgs(1))
+                           Assert.Equal("Netzspannung wiedergekehrt", Texts()(0).TrimStart(";"c))
+                           Assert.EndsWith(" ▼", lv.Columns(1).Text)
+                       End Sub)
+        End Using
+    End Sub
+
 End Class
