@@ -37,9 +37,12 @@ Public Class htmlExport
 
             Dim doc As New PdfDocument()
             doc.Info.Title = rep.Title
-            Dim fontTitle As New XFont(ReportFontResolver.C_Family, 14, XFontStyleEx.Bold)
-            Dim fontHead As New XFont(ReportFontResolver.C_Family, 11, XFontStyleEx.Bold)
-            Dim font As New XFont(ReportFontResolver.C_Family, 8)
+            doc.Options.CompressContentStreams = False
+            ' WinAnsi keeps the report's text readable in the file (German letters included).
+            Dim ansi As New XPdfFontOptions(PdfFontEncoding.WinAnsi)
+            Dim fontTitle As New XFont(ReportFontResolver.C_Family, 14, XFontStyleEx.Bold, ansi)
+            Dim fontHead As New XFont(ReportFontResolver.C_Family, 11, XFontStyleEx.Bold, ansi)
+            Dim font As New XFont(ReportFontResolver.C_Family, 8, XFontStyleEx.Regular, ansi)
             Dim page As PdfPage = Nothing
             Dim gfx As XGraphics = Nothing
             Dim y As Double = 0
@@ -128,10 +131,12 @@ Public Class htmlExport
     ''' Liest die Parameter der .par-Datei und verteilt sie auf die Abschnitte des Berichts sReportName
     ''' </summary>
     Private Shared Function BuildReport(ByVal sTemplateXml As String, ByVal sReportName As String, ByVal sParFile As String, ByVal sGerTyp As String) As Report
+        ' The caller joins the folder and the file name with "\"; outside Windows that is a separator too.
+        sTemplateXml = sTemplateXml.Replace("\"c, Path.DirectorySeparatorChar)
         ' A template missing from the Vorlagen folder is taken from the one shipped with the program.
         If Not File.Exists(sTemplateXml) Then
             Dim sShipped As String = Path.Combine(My.Application.Info.DirectoryPath, "Vorlagen", "Parameter.xml")
-            Directory.CreateDirectory(Path.GetDirectoryName(Path.GetFullPath(sTemplateXml)))
+            Directory.CreateDirectory(Path.GetDirectoryName(sTemplateXml))
             File.Copy(sShipped, sTemplateXml)
         End If
         Dim xRep As XElement = XDocument.Load(sTemplateXml).Root.Elements("Report").FirstOrDefault(Function(r) CStr(r.Attribute("Name")) = sReportName)

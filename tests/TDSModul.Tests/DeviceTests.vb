@@ -150,4 +150,55 @@ Public Class DeviceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ParameterReportIsWrittenAsPdfAndBuiltForThePreview()
+        UiTest.Messages.Clear()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mReadAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           Dim frm = BraveDor.My.MyProject.Forms.frmParameter
+                           Dim sOut As String = modMain.TDSModul.VerzeichnisPDFAusgabe
+                           For Each f As String In Directory.GetFiles(sOut, "*.pdf")
+                               File.Delete(f)
+                           Next
+                           modMain.TDSModul.ReportAutoSave = "1"
+                           modMain.TDSModul.OpenPdf = "0"
+                           DeviceSession.Invoke(frm, "cmdDrucken_Click", Nothing, EventArgs.Empty)
+                           Assert.True(Directory.GetFiles(sOut, "*.pdf").Length = 1, String.Join(" | ", UiTest.Messages))
+                           Dim sPdf As String = Directory.GetFiles(sOut, "*.pdf").Single
+                           Dim sText As String = File.ReadAllText(sPdf, System.Text.Encoding.GetEncoding("Windows-1252"))
+                           Assert.StartsWith("%PDF", sText)
+                           Assert.Contains("(zaa)", sText)
+                           Assert.Contains("(4711)", sText)
+
+                           ' The preview path, with the file names as frmParameter builds them.
+                           Dim sHtml As String = htmlExport.CreatePDFReport_Preview(modMain.TDSModul.VerzeichnisVorlagen & "\Parameter.xml", "K930-TDS_K945-MCO_G964-KM2", modMain.TDSModul.VerzeichnisParameter & "\Temp.par", "TDS")
+                           Assert.Contains("<td>4711</td>", sHtml)
+                           modMain.TDSModul.ReportAutoSave = "0"
+                       End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CommunicationWindowShowsTheTracedTelegrams()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           DeviceSession.Invoke(mdi, "tsmiCommLog_Click", Nothing, EventArgs.Empty)
+                           Dim log = Application.OpenForms.OfType(Of frmCommLog).Single(Function(f) Not f.InvokeRequired)
+                           mdi.mReadAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           Assert.True(UiTest.WaitFor(Function() log.lstTrace.Items.Cast(Of String).Any(Function(l) l.Contains(vbTab & "RX" & vbTab) AndAlso l.Contains("/VALSARIXDTDS-V03.50"))))
+                           Assert.Contains(log.lstTrace.Items.Cast(Of String), Function(l) l.Contains(vbTab & "TX" & vbTab) AndAlso l.Contains("21!"))
+                           ' Closing it detaches the sinks.
+                           log.Close()
+                           Assert.Null(ModEther.FTCPClient.FCBTrace)
+                       End Sub)
+        End Using
+    End Sub
+
 End Class

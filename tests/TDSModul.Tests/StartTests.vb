@@ -16,7 +16,7 @@ Public Class StartTests
                        Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
                        AddHandler Application.Idle, Sub()
                                                         ' The start ends by opening the login form.
-                                                        If sTitle = "" AndAlso Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = "frmPasswordEingabe" AndAlso f.Visible) Then
+                                                        If sTitle = "" AndAlso Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = "frmPasswordEingabe" AndAlso f.Visible AndAlso Not f.InvokeRequired) Then
                                                             sTitle = mdi.Text
                                                             mdi.Close()
                                                         End If

@@ -16,6 +16,11 @@ Public Module UiTest
     ''' What is typed into the special-command password prompt (frmPW); Nothing cancels it.
     ''' </summary>
     Public PasswordAnswer As String = Nothing
+    ''' <summary>
+    ''' Handlers for the program's own modal dialogs, by form name; each is called once a dialog is shown.
+    ''' </summary>
+    Public ReadOnly Dialogs As New Dictionary(Of String, Action(Of Form))
+    Private ReadOnly _handled As New HashSet(Of Form)
 
     Private ReadOnly _lock As New Object
 
@@ -66,6 +71,14 @@ Public Module UiTest
 
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            ' Forms that earlier tests left on their own threads are not this test's.
+            If f.InvokeRequired Then Continue For
+            If Dialogs.ContainsKey(f.Name) AndAlso f.Visible AndAlso f.Modal AndAlso _handled.Add(f) Then
+                ' Posted, so that dialogs the handler opens are answered by the next ticks.
+                Dim handler = Dialogs(f.Name), dlg = f
+                f.BeginInvoke(New Action(Sub() handler(dlg)))
+                Continue For
+            End If
             If f.Name = "frmPW" AndAlso f.Visible Then
                 Dim pw = DirectCast(f, BraveDor.frmPW)
                 If PasswordAnswer Is Nothing Then pw.cmdCancel.PerformClick() Else pw.txtPasswort.Text = PasswordAnswer : pw.cmdOK.PerformClick()
