@@ -201,4 +201,36 @@ Public Class DeviceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PowerSupplyShowsTheBatteryStateOfTheDevice()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           BraveDor.My.MyProject.Forms.mdiTDSModul.Stromversorgung_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Assert.Equal("85", BraveDor.My.MyProject.Forms.frmBatterie.txtRestkapazität.Text)
+                       End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KM2CurrentValuesAndAttachedDevicesOpenWithItsValues()
+        Using dev As New DeviceSession("KM2", "01.20")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mReadAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           Assert.Equal("KM2", TDS.Typ)
+                           Assert.True(mdi.mnuKM2Geraete.Available)
+                           mdi.mAktuelleWerte_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Assert.True(BraveDor.My.MyProject.Forms.frmLatestValues.Visible)
+                           mdi.mnuKM2Geraete_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Assert.True(BraveDor.My.MyProject.Forms.frmKM2Geraete.Visible)
+                       End Sub)
+        End Using
+    End Sub
+
 End Class

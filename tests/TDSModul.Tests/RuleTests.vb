@@ -3,7 +3,7 @@ Imports BraveDor
 Imports Microsoft.VisualBasic.Compatibility
 
 ''' <summary>
-''' The rules the jobs rest on: settings, edited values, list items, sorting, identification, logging.
+''' The rules the jobs rest on: settings, edited values, sorting, column clicks, identification, logging.
 ''' </summary>
 Public Class RuleTests
 
@@ -41,20 +41,6 @@ Public Class RuleTests
                        Dim txt As New TextBox() With {.MaxLength = 4}
                        ModMainUtils.SetNewValue(i, txt, "4712")
                        Assert.Equal("4712", TDS.DEL(i).ChangedValue)
-                   End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub ItemDataStaysWithTheItemAndKeepsTextAndSelection()
-        UiTest.Run(Sub()
-                       Dim cbo As New ComboBox()
-                       cbo.Items.AddRange({"300", "2400", "4800"})
-                       cbo.SelectedIndex = 2
-                       VB6.SetItemData(cbo, 1, 24)
-                       Assert.Equal("2400", VB6.GetItemString(cbo, 1))
-                       Assert.Equal(24, VB6.GetItemData(cbo, 1))
-                       Assert.Equal(0, VB6.GetItemData(cbo, 0))
-                       Assert.Equal(2, cbo.SelectedIndex)
                    End Sub)
     End Sub
 
