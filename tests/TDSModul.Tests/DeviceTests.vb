@@ -233,4 +233,28 @@ Public Class DeviceTests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("TDS", "03.50", "mImpulswerteE_Click", "frmEingaenge")>
+    <InlineData("TDS", "03.50", "mImpulswerteA_Click", "frmAusgaenge")>
+    <InlineData("TDS", "03.50", "mEinstellungen_Click", "frmEinstellungen")>
+    <InlineData("TDS", "03.50", "mDfuTDS_Click", "frmDFU")>
+    <InlineData("MC2", "04.80", "mnuConvertPar_Click", "frmConvertPar")>
+    <InlineData("MC2", "04.80", "mAktuelleWerte_Click", "frmTCValues")>
+    <InlineData("KMU-C", "07.10", "mnuKKorrektur_Click", "frmK_Korrektur")>
+    Public Sub DeviceFormOpensWithTheDevicesValues(ByVal sTyp As String, ByVal sFirmware As String, ByVal sMenu As String, ByVal sForm As String)
+        UiTest.Messages.Clear()
+        Using dev As New DeviceSession(sTyp, sFirmware)
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mReadAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           DeviceSession.Invoke(mdi, sMenu, Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Assert.True(UiTest.WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = sForm AndAlso f.Visible AndAlso Not f.InvokeRequired)), sForm)
+                       End Sub)
+        End Using
+        Assert.DoesNotContain(UiTest.Messages, Function(m) m.StartsWith("EXCEPTION") OrElse m.Contains("antwortet nicht"))
+    End Sub
+
 End Class

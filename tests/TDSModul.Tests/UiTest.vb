@@ -28,6 +28,13 @@ Public Module UiTest
         SyncLock _lock
             Dim err As Exception = Nothing
             Dim t As New Thread(Sub()
+                                    ' As Main does: an exception in an event handler is logged and shown.
+                                    AddHandler Application.ThreadException, Sub(sender, e)
+                                                                                SyncLock Messages
+                                                                                    Messages.Add("EXCEPTION " & e.Exception.ToString)
+                                                                                End SyncLock
+                                                                                BraveDor.ExceptionUtils.ThreadExceptionHandler(sender, e)
+                                                                            End Sub
                                     Dim tmr As New System.Windows.Forms.Timer With {.Interval = 100}
                                     AddHandler tmr.Tick, AddressOf AnswerMessageBoxes
                                     tmr.Start()
