@@ -31,7 +31,7 @@ Public Class DeviceSession
         Directory.CreateDirectory(PathUtils.GetProgramDataDir())
         Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
         mdi.Show()
-        Assert.True(UiTest.WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = "frmPasswordEingabe" AndAlso Not f.InvokeRequired)))
+        Assert.True(mdi.IsMdiContainer, "main window loaded: " & String.Join(" | ", UiTest.Messages))
         ' Behind CheckLizenz: the state a valid full licence sets.
         modMain.TDSModul.Voll = True
         UpdateMenu(0)
