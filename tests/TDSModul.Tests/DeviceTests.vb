@@ -257,4 +257,26 @@ Public Class DeviceTests
         Assert.DoesNotContain(UiTest.Messages, Function(m) m.StartsWith("EXCEPTION") OrElse m.Contains("antwortet nicht"))
     End Sub
 
+    <Fact>
+    Public Sub SavedReadoutOpensAsFileSourceAndShowsItsValues()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mReadAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           ' Every full readout is kept as Temp.par; open it as Datenquelle › Datei.
+                           Dim sPar As String = modMain.TDSModul.VerzeichnisParameter & "\Temp.par"
+                           DeleteData()
+                           UiTest.Dialogs("Parametersatz laden") = Sub(f) UiTest.ChooseFile(f, sPar)
+                           mdi.mQuelleDatei_Click(Nothing, EventArgs.Empty)
+                           UiTest.Dialogs.Clear()
+                           Assert.True(mdi.mQuelleDatei.Checked)
+                           Assert.Equal("TDS", TDS.Typ)
+                           mdi.mReadAllParameter_Click()
+                           Assert.Equal("4711", GetDelValue("zaa"))
+                       End Sub)
+        End Using
+    End Sub
+
 End Class

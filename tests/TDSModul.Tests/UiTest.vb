@@ -76,13 +76,24 @@ Public Module UiTest
         Return CType(target.GetType.GetField(sName, flags).GetValue(target), T)
     End Function
 
+    ''' <summary>
+    ''' Answers a file dialog (its form) with a file name, as a user types it and clicks the first button.
+    ''' </summary>
+    Public Sub ChooseFile(ByVal dlg As Form, ByVal sFile As String)
+        Dim All As Func(Of Control, IEnumerable(Of Control)) = Function(c) c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
+        All(dlg).OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = sFile
+        Dim ok = DirectCast(dlg.AcceptButton, Button)
+        ok.PerformClick()
+    End Sub
+
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             ' Forms that earlier tests left on their own threads are not this test's.
             If f.InvokeRequired Then Continue For
-            If Dialogs.ContainsKey(f.Name) AndAlso f.Visible AndAlso f.Modal AndAlso _handled.Add(f) Then
+            Dim sKey As String = If(Dialogs.ContainsKey(f.Name), f.Name, f.Text)
+            If Dialogs.ContainsKey(sKey) AndAlso f.Visible AndAlso f.Modal AndAlso _handled.Add(f) Then
                 ' Posted, so that dialogs the handler opens are answered by the next ticks.
-                Dim handler = Dialogs(f.Name), dlg = f
+                Dim handler = Dialogs(sKey), dlg = f
                 f.BeginInvoke(New Action(Sub() handler(dlg)))
                 Continue For
             End If
