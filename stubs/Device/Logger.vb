@@ -29,6 +29,8 @@ Public Class Logger
     Private ReadOnly _logLegal As New List(Of String)
     Private ReadOnly _archive As New List(Of KeyValuePair(Of DateTime, Double()))
     Private ReadOnly _buf As New StringBuilder
+    ''' <summary>What the logger sends a while after its reply (the result of a memory command)</summary>
+    Private _later As String = Nothing
 
     Public Shared Function FromArgs(ByVal args As String()) As Logger
         Dim sTyp As String = If(args.Length > 1 AndAlso Not args(1).StartsWith("--"), args(1), "TDS")
@@ -135,8 +137,15 @@ Public Class Logger
             For i As Integer = 0 To n - 1
                 sIn.Append(ChrW(buffer(i) And &H7F))
             Next
-            For Each sReply As String In Receive(sIn.ToString)
-                Dim bytes As Byte() = sReply.Select(Function(c) CByte(AscW(c) And &HFF)).ToArray
+            Dim replies As List(Of String) = Receive(sIn.ToString)
+            If _later IsNot Nothing Then
+                replies.Add(_later)
+                _later = Nothing
+            End If
+            For i As Integer = 0 To replies.Count - 1
+                ' The result of a memory command follows its ACK once the work is done.
+                If i > 0 AndAlso replies(i - 1) = ACK Then Threading.Thread.Sleep(1000)
+                Dim bytes As Byte() = replies(i).Select(Function(c) CByte(AscW(c) And &HFF)).ToArray
                 stream.Write(bytes, 0, bytes.Length)
             Next
         Loop
@@ -263,7 +272,8 @@ Public Class Logger
         ElseIf d.sReadOnly = "R" Then
             bAllowed = False
         Else
-            bAllowed = (d.PasswordVALSARIX AndAlso (_level And 4) <> 0) OrElse (d.PasswordParam AndAlso (_level And 2) <> 0)
+            ' The manufacturer's level writes every writable key, the parameter level the keys open to it.
+            bAllowed = (_level And 4) <> 0 OrElse (d.PasswordParam AndAlso (_level And 2) <> 0)
         End If
         If Not bAllowed Then Return False
         If sKey = "zhaa" Then
@@ -286,7 +296,9 @@ Public Class Logger
         If bNeedsSwitch AndAlso Not Eichschalter Then Return NAK
         Select Case iNr
             Case 7, 8, 9, 22
-                Return ACK & "SPA(0;0;0)" & CRLF
+                ' The memory is cleared after the ACK; its result follows when done.
+                _later = "SPA(0;0;0)" & CRLF
+                Return ACK
             Case 25
                 Return ACK & Frame(STX & "DZ2(Flash Ok)" & CRLF & ETX)
             Case 19

@@ -279,4 +279,25 @@ Public Class DeviceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CalibrationTestPreparationRunsOnTheIdentifiedMaker()
+        UiTest.Messages.Clear()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           modMain.TDSModul.RMAVertreter = True
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mnuMWSVorber_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Dim frm = BraveDor.My.MyProject.Forms.frmMWSVorbereiten
+                           DeviceSession.Invoke(frm, "cmdStart_Click", Nothing, EventArgs.Empty)
+                           UiTest.WaitFor(Function() frm.tMWSVorber_Status.Text <> "in Arbeit...", 60000)
+                           Assert.Equal("VALSARIX", TDS.Hersteller)
+                           Assert.Equal("OK", frm.tMWSVorber_Status.Text)
+                           modMain.TDSModul.RMAVertreter = False
+                       End Sub)
+        End Using
+        Assert.DoesNotContain(UiTest.Messages, Function(m) m.Contains("nicht korrekt") OrElse m.Contains("antwortet nicht"))
+    End Sub
+
 End Class
