@@ -300,4 +300,29 @@ Public Class DeviceTests
         Assert.DoesNotContain(UiTest.Messages, Function(m) m.Contains("nicht korrekt") OrElse m.Contains("antwortet nicht"))
     End Sub
 
+    <Fact>
+    Public Sub ChangedAccessCodeIsTheOneTheDeviceTakesNext()
+        UiTest.Messages.Clear()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mReadAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           mdi.mPasswords_Click(Nothing, EventArgs.Empty)
+                           Dim frm = BraveDor.My.MyProject.Forms.frmPasswords
+                           frm.txtPassword(5).Text = "444444"
+                           frm.txtPassword(6).Text = "444444"
+                           frm.cmdWrite_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Assert.Equal("444444", modMain.TDSModul.Password)
+                           ' The next sign-on with the new code gets the manufacturer's level.
+                           mdi.mReadAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           Assert.Equal("7", GetDelValue("adg"))
+                       End Sub)
+        End Using
+        Assert.DoesNotContain(UiTest.Messages, Function(m) m.Contains("nicht akzeptiert") OrElse m.Contains("antwortet nicht"))
+    End Sub
+
 End Class
