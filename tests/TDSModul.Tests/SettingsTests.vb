@@ -1,7 +1,7 @@
 Imports BraveDor
 
 ''' <summary>
-''' Einstellungen › Schnittstellen: the port settings go into TDSModul.ini.
+''' Einstellungen › Schnittstellen and Hilfe › Protokolldatei: the program's own files.
 ''' </summary>
 Public Class SettingsTests
 
@@ -21,6 +21,27 @@ Public Class SettingsTests
         Dim sIni As String = IniFileUtils.GetIniFileName("TDSModul.ini")
         Assert.Equal("9600", IniFileUtils.ReadConfigString(sIni, "Schnittstelle", "Baudrate", "", False))
         IniFileUtils.WriteConfigString(sIni, "Schnittstelle", "Baudrate", "4800")
+    End Sub
+
+    <Fact>
+    Public Sub ProtocolLogShowsTheStartAndCanBeDeleted()
+        Directory.CreateDirectory(PathUtils.GetProgramDataDir())
+        Dim sLog As String = Path.Combine(IniFileUtils.GetConfigFilePath(), "TDSModul.log")
+        UiTest.Run(Sub()
+                       Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                       mdi.Show()
+                       modMain.TDSModul.Voll = True
+                       mdi.mProtokolldatei_Click(Nothing, EventArgs.Empty)
+                       Dim frm = BraveDor.My.MyProject.Forms.frmLogdatei
+                       Dim lst = UiTest.Member(Of ListBox)(frm, "List1")
+                       Assert.Contains(lst.Items.Cast(Of String), Function(l) l.Contains("gestartet"))
+                       UiTest.Answer = Function(sText, buttons) buttons.First(Function(b) b.Contains("Yes") OrElse b.Contains("Ja"))
+                       frm.cmdRead.PerformClick()
+                       UiTest.Answer = Nothing
+                       Assert.Equal(0, lst.Items.Count)
+                       modMain.TDSModul.Voll = False
+                   End Sub)
+        Assert.False(File.Exists(sLog))
     End Sub
 
 End Class
