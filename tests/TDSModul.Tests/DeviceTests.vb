@@ -325,4 +325,31 @@ Public Class DeviceTests
         Assert.DoesNotContain(UiTest.Messages, Function(m) m.Contains("nicht akzeptiert") OrElse m.Contains("antwortet nicht"))
     End Sub
 
+    <Fact>
+    Public Sub ParameterSetFromAFileIsTransferredToTheDevice()
+        UiTest.Messages.Clear()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           mdi.mReadAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           ' A parameter set as saved before, with another customer number.
+                           Dim enc = System.Text.Encoding.GetEncoding("Windows-1252")
+                           Dim sSet As String = Path.Combine(Path.GetTempPath(), "Satz_" & Guid.NewGuid.ToString("N") & ".par")
+                           File.WriteAllText(sSet, File.ReadAllText(modMain.TDSModul.VerzeichnisParameter & "\Temp.par", enc).Replace("zaa(4711)", "zaa(4799)"), enc)
+                           UiTest.Dialogs("Parametersatz übertragen") = Sub(f) UiTest.ChooseFile(f, sSet)
+                           UiTest.Answer = Function(sText, buttons) If(sText.Contains("überschrieben"), buttons.First(Function(b) b.Contains("Yes") OrElse b.Contains("Ja")), Nothing)
+                           mdi.mTransmitParameterSatz_Click(Nothing, EventArgs.Empty)
+                           Assert.True(UiTest.WaitFor(Function() UiTest.Messages.Any(Function(m) m.Contains("Parameter übertragen")), 60000), String.Join(" | ", UiTest.Messages))
+                           UiTest.Dialogs.Clear()
+                           UiTest.Answer = Nothing
+                           DeviceSession.WaitDone()
+                           mdi.mReadAllParameter_Click()
+                           DeviceSession.WaitDone()
+                           Assert.Equal("4799", GetDelValue("zaa"))
+                       End Sub)
+        End Using
+    End Sub
+
 End Class
