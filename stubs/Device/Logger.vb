@@ -296,8 +296,9 @@ Public Class Logger
         If bNeedsSwitch AndAlso Not Eichschalter Then Return NAK
         Select Case iNr
             Case 7, 8, 9, 22
-                ' The memory is cleared after the ACK; its result follows when done.
-                _later = "SPA(0;0;0)" & CRLF
+                ' The memory is cleared after the ACK; its result follows when done, unless the
+                ' command names the order number to start from (as the MWS scripts' 10(7;0) does).
+                If sPar.Length = 1 Then _later = "SPA(0;0;0)" & CRLF
                 Return ACK
             Case 25
                 Return ACK & Frame(STX & "DZ2(Flash Ok)" & CRLF & ETX)

@@ -280,7 +280,7 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub CalibrationTestPreparationRunsOnTheIdentifiedMaker()
+    Public Sub CalibrationTestIsPreparedAndEndedOnTheIdentifiedMaker()
         UiTest.Messages.Clear()
         Using dev As New DeviceSession("TDS", "03.50")
             UiTest.Run(Sub()
@@ -294,6 +294,14 @@ Public Class DeviceTests
                            UiTest.WaitFor(Function() frm.tMWSVorber_Status.Text <> "in Arbeit...", 60000)
                            Assert.Equal("VALSARIX", TDS.Hersteller)
                            Assert.Equal("OK", frm.tMWSVorber_Status.Text)
+
+                           ' Ending the test restores the set saved before it.
+                           mdi.mnuMWSPruefEnde_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Dim frmEnde = BraveDor.My.MyProject.Forms.frmMWSBeenden
+                           DeviceSession.Invoke(frmEnde, "cmdStart_Click", Nothing, EventArgs.Empty)
+                           UiTest.WaitFor(Function() frmEnde.tMWSEnde_Status.Text = "OK" OrElse frmEnde.tMWSEnde_Status.Text.Contains("nicht"), 60000)
+                           Assert.Equal("OK", frmEnde.tMWSEnde_Status.Text)
                            modMain.TDSModul.RMAVertreter = False
                        End Sub)
         End Using
