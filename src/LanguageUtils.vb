@@ -4,10 +4,8 @@
 ''' <remarks>Das Projekt enthält keine Übersetzungen: der deutsche Vorgabetext des Aufrufers ist der Text.</remarks>
 Public Class LanguageUtils
 
-    Private ReadOnly _bUseDefault As Boolean
-
+    ''' <param name="bUseDefault">With no translations the default text is always used.</param>
     Public Sub New(ByVal bUseDefault As Boolean)
-        _bUseDefault = bUseDefault
     End Sub
 
     ''' <summary>

@@ -29,18 +29,12 @@ Public Class ModMainUtils
 
             TDS.DEL(mNrDEL).ChangedValue = mValue
         ElseIf TypeOf mcontrol Is ComboBox AndAlso IsNumeric(mValue) Then
-            ' Lists whose items carry ItemData are chosen by it, all others by position.
+            ' Lists whose items carry ItemData are chosen by it (none selected where no item fits),
+            ' all others by position.
             Dim cbo = CType(mcontrol, ComboBox)
+            Dim dataItems = cbo.Items.OfType(Of VB6.ListBoxItem).Where(Function(it) it.ItemData <> -1).ToList
             Dim iIndex As Integer = CInt(mValue)
-            For i As Integer = 0 To cbo.Items.Count - 1
-                If TypeOf cbo.Items(i) Is VB6.ListBoxItem AndAlso VB6.GetItemData(cbo, i) <> -1 Then
-                    iIndex = -1
-                    If VB6.GetItemData(cbo, i) = CInt(mValue) Then
-                        iIndex = i
-                        Exit For
-                    End If
-                End If
-            Next
+            If dataItems.Count > 0 Then iIndex = cbo.Items.IndexOf(dataItems.FirstOrDefault(Function(it) it.ItemData = CInt(mValue)))
             TDS.DEL(mNrDEL).ChangedValue = mValue
             If iIndex < cbo.Items.Count AndAlso cbo.SelectedIndex <> iIndex Then cbo.SelectedIndex = iIndex
         Else

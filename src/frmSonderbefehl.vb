@@ -23,11 +23,7 @@ Friend Class frmSonderbefehl
         TDSModul.window = "FRMSONDERBEFEHL"
         TDSModul.Formular = Me
         If Not StartReadParameter(True) Then Return
-
-        Do While mdiTDSModul.FAnimationIsRunning
-            Threading.Thread.Sleep(50)
-            Application.DoEvents()
-        Loop
+        mdiTDSModul.ShowFormular()
 
         ' The telegram's own command is the last one that expects the answer given above.
         For i As Integer = UBound(TDSModul.Command) To 0 Step -1

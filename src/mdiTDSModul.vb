@@ -32,7 +32,7 @@ Friend Class mdiTDSModul
     ''' This waits for a running animation, polling every 50 ms with DoEvents. Other UI events can
     ''' run inside this loop.
     ''' </summary>
-    Private Sub ShowFormular()
+    Public Sub ShowFormular()
         Do While FAnimationIsRunning
             Thread.Sleep(50)
             System.Windows.Forms.Application.DoEvents()
