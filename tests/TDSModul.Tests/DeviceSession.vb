@@ -45,10 +45,25 @@ Public Class DeviceSession
     End Sub
 
     ''' <summary>
+    ''' Geräte-Funktionen › Alle Parameter: reads every value of the device and waits for the end.
+    ''' </summary>
+    Public Shared Sub ReadAll()
+        BraveDor.My.MyProject.Forms.mdiTDSModul.mReadAllParameter_Click()
+        WaitDone()
+    End Sub
+
+    ''' <summary>
     ''' Waits until the running command set has ended.
     ''' </summary>
     Public Shared Sub WaitDone()
         Assert.True(UiTest.WaitFor(Function() Not BraveDor.My.MyProject.Forms.mdiTDSModul.FAnimationIsRunning, 60000))
+    End Sub
+
+    ''' <summary>
+    ''' No command was refused by the device or left unanswered, as the program reports either.
+    ''' </summary>
+    Public Shared Sub AssertNoCommandFailed()
+        Assert.DoesNotContain(UiTest.Messages, Function(m) m.Contains("nicht akzeptiert") OrElse m.Contains("antwortet nicht"))
     End Sub
 
     Public Shared Sub Invoke(ByVal target As Object, ByVal sMethod As String, ParamArray args As Object())

@@ -12,8 +12,7 @@ Public Class DeviceTests
             UiTest.Run(Sub()
                            dev.Connect("333333")
                            Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            Assert.Equal("TDS", TDS.Typ)
                            Assert.Equal("VALSARIX", TDS.Hersteller)
                            Assert.Equal("TDS-V03.50", UiTest.Member(Of ToolStripStatusLabel)(mdi, "tsslSoftware").Text)
@@ -27,12 +26,11 @@ Public Class DeviceTests
                            DeviceSession.Invoke(frm, "ListView1_AfterLabelEdit", lv, New LabelEditEventArgs(item.Index, "4712"))
                            DeviceSession.Invoke(frm, "cmdWrite_Click", Nothing, EventArgs.Empty)
                            DeviceSession.WaitDone()
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            Assert.Equal("4712", GetDelValue("zaa"))
                        End Sub)
         End Using
-        Assert.DoesNotContain(UiTest.Messages, Function(m) m.Contains("nicht akzeptiert") OrElse m.Contains("antwortet nicht"))
+        DeviceSession.AssertNoCommandFailed()
     End Sub
 
     <Fact>
@@ -58,7 +56,7 @@ Public Class DeviceTests
                            Assert.EndsWith("+01", GetDelValue("zhaa"))
                        End Sub)
         End Using
-        Assert.DoesNotContain(UiTest.Messages, Function(m) m.Contains("nicht akzeptiert") OrElse m.Contains("antwortet nicht"))
+        DeviceSession.AssertNoCommandFailed()
     End Sub
 
     <Fact>
@@ -114,8 +112,7 @@ Public Class DeviceTests
             UiTest.Run(Sub()
                            dev.Connect("999999")
                            Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            Assert.Equal("0", GetDelValue("adg"))
                            Assert.False(GetRechte("PAR"))
                            TDS.DEL(GetArrayNumber("zaa")).ChangedValue = "4712"
@@ -156,9 +153,7 @@ Public Class DeviceTests
         Using dev As New DeviceSession("TDS", "03.50")
             UiTest.Run(Sub()
                            dev.Connect("333333")
-                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            Dim frm = BraveDor.My.MyProject.Forms.frmParameter
                            Dim sOut As String = modMain.TDSModul.VerzeichnisPDFAusgabe
                            For Each f As String In Directory.GetFiles(sOut, "*.pdf")
@@ -190,8 +185,7 @@ Public Class DeviceTests
                            Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
                            DeviceSession.Invoke(mdi, "tsmiCommLog_Click", Nothing, EventArgs.Empty)
                            Dim log = Application.OpenForms.OfType(Of frmCommLog).Single(Function(f) Not f.InvokeRequired)
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            Assert.True(UiTest.WaitFor(Function() log.lstTrace.Items.Cast(Of String).Any(Function(l) l.Contains(vbTab & "RX" & vbTab) AndAlso l.Contains("/VALSARIXDTDS-V03.50"))))
                            Assert.Contains(log.lstTrace.Items.Cast(Of String), Function(l) l.Contains(vbTab & "TX" & vbTab) AndAlso l.Contains("21!"))
                            ' Closing it detaches the sinks.
@@ -219,8 +213,7 @@ Public Class DeviceTests
             UiTest.Run(Sub()
                            dev.Connect("333333")
                            Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            Assert.Equal("KM2", TDS.Typ)
                            Assert.True(mdi.mnuKM2Geraete.Available)
                            mdi.mAktuelleWerte_Click(Nothing, EventArgs.Empty)
@@ -247,8 +240,7 @@ Public Class DeviceTests
             UiTest.Run(Sub()
                            dev.Connect("333333")
                            Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            DeviceSession.Invoke(mdi, sMenu, Nothing, EventArgs.Empty)
                            DeviceSession.WaitDone()
                            Assert.True(UiTest.WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = sForm AndAlso f.Visible AndAlso Not f.InvokeRequired)), sForm)
@@ -263,8 +255,7 @@ Public Class DeviceTests
             UiTest.Run(Sub()
                            dev.Connect("333333")
                            Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            ' Every full readout is kept as Temp.par; open it as Datenquelle › Datei.
                            Dim sPar As String = modMain.TDSModul.VerzeichnisParameter & "\Temp.par"
                            DeleteData()
@@ -315,8 +306,7 @@ Public Class DeviceTests
             UiTest.Run(Sub()
                            dev.Connect("333333")
                            Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            mdi.mPasswords_Click(Nothing, EventArgs.Empty)
                            Dim frm = BraveDor.My.MyProject.Forms.frmPasswords
                            frm.txtPassword(5).Text = "444444"
@@ -325,12 +315,11 @@ Public Class DeviceTests
                            DeviceSession.WaitDone()
                            Assert.Equal("444444", modMain.TDSModul.Password)
                            ' The next sign-on with the new code gets the manufacturer's level.
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            Assert.Equal("7", GetDelValue("adg"))
                        End Sub)
         End Using
-        Assert.DoesNotContain(UiTest.Messages, Function(m) m.Contains("nicht akzeptiert") OrElse m.Contains("antwortet nicht"))
+        DeviceSession.AssertNoCommandFailed()
     End Sub
 
     <Fact>
@@ -340,8 +329,7 @@ Public Class DeviceTests
             UiTest.Run(Sub()
                            dev.Connect("333333")
                            Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            ' A parameter set as saved before, with another customer number.
                            Dim enc = System.Text.Encoding.GetEncoding("Windows-1252")
                            Dim sSet As String = Path.Combine(Path.GetTempPath(), "Satz_" & Guid.NewGuid.ToString("N") & ".par")
@@ -353,8 +341,7 @@ Public Class DeviceTests
                            UiTest.Dialogs.Clear()
                            UiTest.Answer = Nothing
                            DeviceSession.WaitDone()
-                           mdi.mReadAllParameter_Click()
-                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
                            Assert.Equal("4799", GetDelValue("zaa"))
                        End Sub)
         End Using
