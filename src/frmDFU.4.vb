@@ -136,7 +136,7 @@ Partial Friend Class frmDFU
 		End If
 		chkURL = sFehler
 	End Function
-	Function chkIPAdresse(ByRef sIPAdresse As String, ByRef sIPArt As String) As String
+	Shared Function chkIPAdresse(ByRef sIPAdresse As String, ByRef sIPArt As String) As String
 		Dim sFehler As String
 		Dim sTeile() As String
 		sFehler = ""

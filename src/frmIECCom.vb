@@ -36,9 +36,9 @@ Friend Class frmIECCom
     End Sub
 
     Private Sub frmIECCom_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
-        ' Load sets Cancel when the device is still sending; hiding on activation ends the modal
+        ' Load sets Cancel when the device is still sending; closing on activation ends the modal
         ' dialog.
-        If Cancel = True Then Me.Hide()
+        If Cancel = True Then Me.Close()
     End Sub
 
     Private Sub frmIECCom_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Load
@@ -82,12 +82,12 @@ Friend Class frmIECCom
         If FCom.CDHolding = False Then gCloseCOMPort()
         FCom.Tag = ""
         Cancel = True
-        Me.Hide()
+        Me.Close()
 
     End Sub
     Private Sub Finish()
         FCom.Tag = ""
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Public Sub Receive()

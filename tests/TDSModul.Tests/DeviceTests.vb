@@ -125,7 +125,7 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub LogbookIsReadIntoTheListAndAColumnClickSortsIt()
+    Public Sub LogbooksArchiveAndATelegramAreReadOneAfterTheOtherSortedSavedAndTheProgramEnds()
         Using dev As New DeviceSession("TDS", "03.50")
             UiTest.Run(Sub()
                            dev.Connect("333333")
@@ -143,6 +143,26 @@ Public Class DeviceTests
                            DeviceSession.Invoke(frm, "ListViewColumnClick", lv, New ColumnClickEventArgs(1))
                            Assert.Equal("Netzspannung wiedergekehrt", Texts()(0).TrimStart(";"c))
                            Assert.EndsWith(" ▼", lv.Columns(1).Text)
+
+                           ' The windows are usable again after each read: the eLog, the archive of the
+                           ' default date range and another telegram follow in the same session.
+                           For Each iTab As Integer In {1, 2, 3}
+                               Assert.True(frm.cmdReadLog.Enabled AndAlso mdi.Enabled, "Lesen usable before tab " & iTab)
+                               frm.Tab1.SelectedIndex = iTab
+                               If iTab = 3 Then frm.cbTelegramme.SelectedIndex = 5
+                               frm.cmdReadLog.PerformClick()
+                           Next
+                           Assert.Equal(2, frm.lvLog_1.Items.Count)
+                           Assert.Equal(3, frm.lvLog_2.Items.Count)
+                           Assert.Contains("0.2.(123456;TDS)", frm._txtOrigTel_3.Text)
+
+                           Dim sFile As String = Path.Combine(Path.GetTempPath(), "Telegramm_" & Guid.NewGuid.ToString("N") & ".txt")
+                           UiTest.Dialogs("Datei speichern?") = Sub(f) UiTest.ChooseFile(f, sFile)
+                           frm.cmdSave.PerformClick()
+                           UiTest.Dialogs.Clear()
+                           Assert.Contains("0.2.(123456;TDS)", File.ReadAllText(sFile))
+                           mdi.mBeenden_Click(Nothing, EventArgs.Empty)
+                           Assert.True(mdi.IsDisposed, String.Join(" | ", UiTest.Messages))
                        End Sub)
         End Using
     End Sub
