@@ -29,14 +29,15 @@ Public Class ModMainUtils
 
             TDS.DEL(mNrDEL).ChangedValue = mValue
         ElseIf TypeOf mcontrol Is ComboBox AndAlso IsNumeric(mValue) Then
-            ' Lists whose items carry ItemData are chosen by it (none selected where no item fits),
-            ' all others by position.
+            ' The item that carries the value as ItemData, else the one whose text it is, else the one at
+            ' that position; none where no item fits.
             Dim cbo = CType(mcontrol, ComboBox)
-            Dim dataItems = cbo.Items.OfType(Of VB6.ListBoxItem).Where(Function(it) it.ItemData <> -1).ToList
-            Dim iIndex As Integer = CInt(mValue)
-            If dataItems.Count > 0 Then iIndex = cbo.Items.IndexOf(dataItems.FirstOrDefault(Function(it) it.ItemData = CInt(mValue)))
+            Dim items = cbo.Items.Cast(Of Object).ToList
+            Dim iIndex As Integer = items.FindIndex(Function(it) TypeOf it Is VB6.ListBoxItem AndAlso CType(it, VB6.ListBoxItem).ItemData = CDbl(mValue))
+            If iIndex < 0 Then iIndex = items.FindIndex(Function(it) it.ToString = mValue)
+            If iIndex < 0 AndAlso CDbl(mValue) >= 0 AndAlso CDbl(mValue) < items.Count Then iIndex = CInt(mValue)
             TDS.DEL(mNrDEL).ChangedValue = mValue
-            If iIndex < cbo.Items.Count AndAlso cbo.SelectedIndex <> iIndex Then cbo.SelectedIndex = iIndex
+            If cbo.SelectedIndex <> iIndex Then cbo.SelectedIndex = iIndex
         Else
             mcontrol.Text = CStr(mValue)
             TDS.DEL(mNrDEL).ChangedValue = mcontrol.Text

@@ -368,6 +368,14 @@ Partial Friend Class frmDFU
         eventArgs.Cancel = Cancel
     End Sub
 
+    ''' <summary>
+    ''' Mono checks every control of a closing form, hidden ones too (the IP check of a TDS or MCO),
+    ''' which Windows never does; only the visible ones are checked here.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateChildren(ValidationConstraints.Selectable Or ValidationConstraints.Visible)
+    End Function
+
     Private Sub cboEingehendeVerb_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboEingehendeVerb.SelectedIndexChanged
         gCheckFormat(CStr(cboEingehendeVerb.Tag), CStr(cboEingehendeVerb.SelectedIndex), cboEingehendeVerb)
 

@@ -83,14 +83,20 @@ Public Class Logger
             Case "abe" : Return Firmware
             Case "ada" : Return "Messstelle 1"
             Case "zaa" : Return "4711"
+            ' A time window of 60 minutes, Monday to Friday (mask 031) from 08:00 (ddd sss ttHHMM).
+            Case "zbaj" : Return "060031000800"
         End Select
         Select Case d.sFormat
             Case "ZCB", "ZDB" : Return "001.000"
             Case "L+." : Return If(sKey.StartsWith("zf"), "0001234.5", "0000000.0")
             Case "F." : Return "0.0"
             Case "15" : Return "240101120000+01"
+            Case "1" : Return "0"
         End Select
-        ' A list or range of valid values starts at its first value.
+        ' The default that the catalogue's description names ("def = 5"), else a list or range of
+        ' valid values starts at its first value.
+        Dim mDef As Match = Regex.Match(d.Description, "def\s*=\s*(\d+)")
+        If mDef.Success Then Return mDef.Groups(1).Value
         Dim sValid As String = d.ValidValueDB
         If sValid <> "" Then
             Dim m As Match = Regex.Match(sValid, "^-?\d+")

@@ -241,9 +241,71 @@ Public Class DeviceTests
                            Assert.True(BraveDor.My.MyProject.Forms.frmLatestValues.Visible)
                            mdi.mnuKM2Geraete_Click(Nothing, EventArgs.Empty)
                            DeviceSession.WaitDone()
-                           Assert.True(BraveDor.My.MyProject.Forms.frmKM2Geraete.Visible)
+                           Dim frm = BraveDor.My.MyProject.Forms.frmKM2Geraete
+                           Assert.True(frm.Visible)
+                           ' The baud list holds the rates as texts: the device's rate is shown.
+                           Assert.Equal("300", frm._cbbaudGer_0.Text)
                        End Sub)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub InterfacesShowTheDevicesRateAndATimeWindowIsWrittenAndReadBack()
+        UiTest.Messages.Clear()
+        Using dev As New DeviceSession("MC2", "04.80")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
+                           DeviceSession.ReadAll()
+                           mdi.mDfuTDS_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Dim frm = BraveDor.My.MyProject.Forms.frmDFU
+                           ' The device's 300 baud on COM1 is shown as the variable protocol.
+                           Assert.Equal("Variabel", UiTest.Member(Of ComboBox())(frm, "cboProtokoll")(0).Text)
+
+                           ' An analog modem, reachable 30 minutes on Saturdays from 10:15.
+                           frm.cboSchnittstellentyp.SelectedIndex = 1
+                           UiTest.Dialogs("frmZeitfenster") = Sub(f)
+                                                                  Dim dlg = DirectCast(f, frmZeitfenster)
+                                                                  dlg.udDauer.Value = 30
+                                                                  Dim days = UiTest.Member(Of CheckBox())(dlg, "chkTag")
+                                                                  For i As Integer = 0 To 6
+                                                                      days(i).Checked = (i = 5)
+                                                                  Next
+                                                                  dlg.udZeitfensterHH.Value = 10
+                                                                  dlg.udZeitfensterMIN.Value = 15
+                                                                  dlg.cmdOk.PerformClick()
+                                                              End Sub
+                           frm.cmdZeitfenster.PerformClick()
+                           UiTest.Dialogs.Clear()
+                           DeviceSession.Invoke(frm, "cmdWriteImpulswerte_Click", Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           DeviceSession.ReadAll()
+                           Assert.Equal("030032001015", GetDelValue("zbaj"))
+                           frm.Close()
+                           Assert.True(frm.IsDisposed, String.Join(" | ", UiTest.Messages))
+                       End Sub)
+        End Using
+        DeviceSession.AssertNoCommandFailed()
+    End Sub
+
+    <Fact>
+    Public Sub KCorrectionOffersAga8WithTheDevicesRangeSetting()
+        UiTest.Messages.Clear()
+        Using dev As New DeviceSession("KMU-C", "07.10")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           DeviceSession.ReadAll()
+                           DeviceSession.Invoke(BraveDor.My.MyProject.Forms.mdiTDSModul, "mnuKKorrektur_Click", Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Dim frm = BraveDor.My.MyProject.Forms.frmK_Korrektur
+                           frm.cboKBerechnung.SelectedIndex = 4
+                           Assert.True(frm.pnlAGA8.Visible)
+                           ' zjiv 0: the standard AGA8 range, so no extended-range note.
+                           Assert.False(frm.lblAGA8_Erweitert.Visible)
+                       End Sub)
+        End Using
+        Assert.DoesNotContain(UiTest.Messages, Function(m) m.StartsWith("EXCEPTION"))
     End Sub
 
     <Theory>
@@ -253,7 +315,6 @@ Public Class DeviceTests
     <InlineData("TDS", "03.50", "mDfuTDS_Click", "frmDFU")>
     <InlineData("MC2", "04.80", "mnuConvertPar_Click", "frmConvertPar")>
     <InlineData("MC2", "04.80", "mAktuelleWerte_Click", "frmTCValues")>
-    <InlineData("KMU-C", "07.10", "mnuKKorrektur_Click", "frmK_Korrektur")>
     Public Sub DeviceFormOpensWithTheDevicesValues(ByVal sTyp As String, ByVal sFirmware As String, ByVal sMenu As String, ByVal sForm As String)
         UiTest.Messages.Clear()
         Using dev As New DeviceSession(sTyp, sFirmware)
@@ -264,6 +325,10 @@ Public Class DeviceTests
                            DeviceSession.Invoke(mdi, sMenu, Nothing, EventArgs.Empty)
                            DeviceSession.WaitDone()
                            Assert.True(UiTest.WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = sForm AndAlso f.Visible AndAlso Not f.InvokeRequired)), sForm)
+                           ' The form's own checks accept the device's values, so it closes.
+                           Dim frm = Application.OpenForms.Cast(Of Form).First(Function(f) f.Name = sForm AndAlso Not f.InvokeRequired)
+                           frm.Close()
+                           Assert.True(frm.IsDisposed, String.Join(" | ", UiTest.Messages))
                        End Sub)
         End Using
         Assert.DoesNotContain(UiTest.Messages, Function(m) m.StartsWith("EXCEPTION") OrElse m.Contains("antwortet nicht"))
