@@ -21,7 +21,10 @@ Friend Class FrmKunden
         _sKundenPath = sKundenPath
         _sGerFilter = sGerFilter
         _iLizAnzahl = iLizAnzahl
+        ' MoTeKuLi's constructor clears the shared changed flag; the list's unsaved changes keep it.
+        Dim bGeändert As Boolean = KunTabIstGeändert
         _moteKuLi = New MoteKundenListe.MoTeKuLi(lvKunden, sKundenPath, sGerFilter, lblAnzahl, iLizAnzahl)
+        KunTabIstGeändert = bGeändert
     End Sub
 
     Public ReadOnly Property FMoteKuLi As MoteKundenListe.MoTeKuLi

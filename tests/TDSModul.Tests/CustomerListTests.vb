@@ -50,6 +50,9 @@ Public Class CustomerListTests
                        frm.lvKunden.Items.Cast(Of ListViewItem).First(Function(it) it.SubItems(2).Text = "Stadtwerke").Selected = True
                        EnterCustomer("Stadtwerke Süd", "127.0.0.1:5000")
                        frm.cmdEdit.PerformClick()
+                       ' A cancelled new entry keeps the changes before it for saving.
+                       UiTest.Dialogs("FrmKunEdit") = Sub(f) DirectCast(f, FrmKunEdit).cmdCancel.PerformClick()
+                       frm.cmdNeu.PerformClick()
                        frm.Close()
 
                        Dim frm2 As New FrmKunden(sDir, "", 1000)
