@@ -423,7 +423,9 @@ Friend Class mdiTDSModul
             mQuelleTDS.Checked = False
             SaveValues(21)
             HideAllWindows(Me.Name, iTyp)
-            If mQuelleTDS.Checked Then
+            ' A transfer (iTyp 3) keeps the device's type, which mTransmitParameterSatz_Click
+            ' compares with the file's.
+            If mQuelleTDS.Checked Or iTyp = 3 Then
             Else
                 ' The previous type and firmware are saved before the parameter-set values replace
                 ' them. The check below then detects a change of device type.

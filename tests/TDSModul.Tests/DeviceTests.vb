@@ -415,13 +415,24 @@ Public Class DeviceTests
                            dev.Connect("333333")
                            Dim mdi = BraveDor.My.MyProject.Forms.mdiTDSModul
                            DeviceSession.ReadAll()
-                           ' A parameter set as saved before, with another customer number.
+                           ' Parameter sets as saved before, with another customer number.
                            Dim enc = System.Text.Encoding.GetEncoding("Windows-1252")
-                           Dim sSet As String = Path.Combine(Path.GetTempPath(), "Satz_" & Guid.NewGuid.ToString("N") & ".par")
-                           File.WriteAllText(sSet, File.ReadAllText(modMain.TDSModul.VerzeichnisParameter & "\Temp.par", enc).Replace("zaa(4711)", "zaa(4799)"), enc)
-                           UiTest.Dialogs("Parametersatz übertragen") = Sub(f) UiTest.ChooseFile(f, sSet)
+                           Dim sSaved As String = File.ReadAllText(modMain.TDSModul.VerzeichnisParameter & "\Temp.par", enc)
+                           Dim Transmit = Sub(sText As String)
+                                              Dim sSet As String = Path.Combine(Path.GetTempPath(), "Satz_" & Guid.NewGuid.ToString("N") & ".par")
+                                              File.WriteAllText(sSet, sText, enc)
+                                              UiTest.Dialogs("Parametersatz übertragen") = Sub(f) UiTest.ChooseFile(f, sSet)
+                                              mdi.mTransmitParameterSatz_Click(Nothing, EventArgs.Empty)
+                                          End Sub
                            UiTest.Answer = Function(sText, buttons) If(sText.Contains("überschrieben"), buttons.First(Function(b) b.Contains("Yes") OrElse b.Contains("Ja")), Nothing)
-                           mdi.mTransmitParameterSatz_Click(Nothing, EventArgs.Empty)
+                           ' One of another device type is refused and nothing is written.
+                           Transmit(sSaved.Replace("/VALSARIXDTDS-V03.50", "/VALSARIXDMC2-V04.80").Replace("abb(G000/TDS)", "abb(G000/MC2)").Replace("zaa(4711)", "zaa(4798)"))
+                           Assert.Contains(UiTest.Messages, Function(m) m.Contains("unterschiedlich"))
+                           mdi.mQuelleTDS_Click(mdi.mQuelleTDS, EventArgs.Empty)
+                           DeviceSession.ReadAll()
+                           Assert.Equal("4711", GetDelValue("zaa"))
+
+                           Transmit(sSaved.Replace("zaa(4711)", "zaa(4799)"))
                            Assert.True(UiTest.WaitFor(Function() UiTest.Messages.Any(Function(m) m.Contains("Parameter übertragen")), 60000), String.Join(" | ", UiTest.Messages))
                            UiTest.Dialogs.Clear()
                            UiTest.Answer = Nothing

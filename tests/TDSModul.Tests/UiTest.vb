@@ -87,6 +87,8 @@ Public Module UiTest
     End Sub
 
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
+        ' A dialog that is shown again (a file dialog is one form for every call) is answered again.
+        _handled.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             ' Forms that earlier tests left on their own threads are not this test's.
             If f.InvokeRequired Then Continue For
