@@ -1082,7 +1082,7 @@ Friend Class mdiTDSModul
                 gwriteIniFileValue(inifile, "Schnittstelle", "Modeminitialsierung1", TDSModul.Modeminit1)
                 gwriteIniFileValue(inifile, "Schnittstelle", "Modeminitialsierung2", TDSModul.Modeminit2)
                 gwriteIniFileValue(inifile, "Schnittstelle", "Amtsholung", TDSModul.Amtsholung)
-                gwriteIniFileValue(inifile, "Schnittstelle", "Bluetooth", CStr(TDSModul.Bluetooth))
+                gwriteIniFileValue(inifile, "Schnittstelle", "Bluetooth", If(TDSModul.Bluetooth, "Wahr", "Falsch"))
                 gwriteIniFileValue(inifile, "Schnittstelle", "COM", CStr(TDSModul.Schnittstelle))
                 If nForm.cboProtokoll.SelectedItem.ToString = "fix" Then
                     'Schreiben in globale Variable

@@ -2033,7 +2033,7 @@ Fehler:
             lstForms = MyHelper.GetOpenForms()
             For Each frm As Form In lstForms
                 If frm.Name <> mform And frm.Name <> mdiTDSModul.Name Then
-                    If iTyp = 1 And frm.Name <> "frmInit" Then
+                    If iTyp = 1 And frm.Name <> "frmInit" And frm.Name <> "frmModem" Then
                         frm.Close()
                     ElseIf (iTyp = 2 Or iTyp = 3) And frm.Name <> "frmModem" Then
                         frm.Close()

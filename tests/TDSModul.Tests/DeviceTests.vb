@@ -385,6 +385,34 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub InitialisationOverTheLinkWritesTheChosenValuesAndKeepsADatedSet()
+        UiTest.Messages.Clear()
+        Using dev As New DeviceSession("TDS", "03.50")
+            UiTest.Run(Sub()
+                           dev.Connect("333333")
+                           modMain.TDSModul.RMAVertreter = True
+                           Dim DatedSets = Function() Directory.GetFiles(PathUtils.GetProgramDataDir()).Count(Function(f) f.Contains("_TDS_") AndAlso f.EndsWith(".par") AndAlso Not f.Contains("vorEich"))
+                           Dim iSets As Integer = DatedSets()
+                           ' No parameter set: the device's own values are the base.
+                           UiTest.Dialogs("Parametersatz laden") = Sub(f) DirectCast(f.CancelButton, Button).PerformClick()
+                           BraveDor.My.MyProject.Forms.mdiTDSModul.mInit_Click(Nothing, EventArgs.Empty)
+                           UiTest.Dialogs.Clear()
+                           Dim frm = BraveDor.My.MyProject.Forms.frmInit
+                           frm._ChkButton_0.Checked = True
+                           frm.txtKundennummerVALSARIX.Text = "4713"
+                           frm.cmdInit.PerformClick()
+                           Assert.True(UiTest.WaitFor(Function() UiTest.Messages.Any(Function(m) m.Contains("Initialisierung OK!")), 60000), String.Join(" | ", UiTest.Messages))
+                           Assert.Equal(iSets + 1, DatedSets())
+                           modMain.TDSModul.RMAVertreter = False
+                           BraveDor.My.MyProject.Forms.mdiTDSModul.mQuelleTDS_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.ReadAll()
+                           Assert.Equal("4713", GetDelValue("zaa"))
+                       End Sub)
+        End Using
+        DeviceSession.AssertNoCommandFailed()
+    End Sub
+
+    <Fact>
     Public Sub ChangedAccessCodeIsTheOneTheDeviceTakesNext()
         UiTest.Messages.Clear()
         Using dev As New DeviceSession("TDS", "03.50")

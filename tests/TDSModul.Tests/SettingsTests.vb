@@ -16,10 +16,17 @@ Public Class SettingsTests
                        Assert.True(frm.Visible)
                        frm.cboProtokoll.SelectedIndex = frm.cboProtokoll.Items.Cast(Of Object).ToList.FindIndex(Function(o) o.ToString = "fix")
                        frm.Baudrate.SelectedItem = frm.Baudrate.Items.Cast(Of Object).First(Function(o) o.ToString = "9600")
+                       frm.chkBluetooth.CheckState = CheckState.Checked
                        DeviceSession.Invoke(frm, "cmdTransferOK_Click", Nothing, EventArgs.Empty)
+                       ' The next start reads the ticked Bluetooth setting back.
+                       modMain.TDSModul.Bluetooth = False
+                       GetType(modMain).GetMethod("gReadIniDatei", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, Nothing)
+                       Assert.True(modMain.TDSModul.Bluetooth)
+                       modMain.TDSModul.Bluetooth = False
                    End Sub)
         Dim sIni As String = IniFileUtils.GetIniFileName("TDSModul.ini")
         Assert.Equal("9600", IniFileUtils.ReadConfigString(sIni, "Schnittstelle", "Baudrate", "", False))
+        IniFileUtils.WriteConfigString(sIni, "Schnittstelle", "Bluetooth", "Falsch")
         IniFileUtils.WriteConfigString(sIni, "Schnittstelle", "Baudrate", "4800")
     End Sub
 
