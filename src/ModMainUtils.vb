@@ -29,12 +29,12 @@ Public Class ModMainUtils
 
             TDS.DEL(mNrDEL).ChangedValue = mValue
         ElseIf TypeOf mcontrol Is ComboBox AndAlso IsNumeric(mValue) Then
-            ' The item that carries the value as ItemData, else the one whose text it is, else the one at
-            ' that position; none where no item fits.
+            ' The item that carries the value as ItemData, else the one whose text it is (as a number:
+            ' "001.000" is the item "1"), else the one at that position; none where no item fits.
             Dim cbo = CType(mcontrol, ComboBox)
             Dim items = cbo.Items.Cast(Of Object).ToList
             Dim iIndex As Integer = items.FindIndex(Function(it) TypeOf it Is VB6.ListBoxItem AndAlso CType(it, VB6.ListBoxItem).ItemData = CDbl(mValue))
-            If iIndex < 0 Then iIndex = items.FindIndex(Function(it) it.ToString = mValue)
+            If iIndex < 0 Then iIndex = items.FindIndex(Function(it) it.ToString = mValue OrElse IsNumeric(ConvertDecimalSeparator(it.ToString)) AndAlso CDbl(ConvertDecimalSeparator(it.ToString)) = CDbl(ConvertDecimalSeparator(mValue)))
             If iIndex < 0 AndAlso CDbl(mValue) >= 0 AndAlso CDbl(mValue) < items.Count Then iIndex = CInt(mValue)
             TDS.DEL(mNrDEL).ChangedValue = mValue
             If cbo.SelectedIndex <> iIndex Then cbo.SelectedIndex = iIndex

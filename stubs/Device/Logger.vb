@@ -85,9 +85,13 @@ Public Class Logger
             Case "zaa" : Return "4711"
             ' A time window of 60 minutes, Monday to Friday (mask 031) from 08:00 (ddd sss ttHHMM).
             Case "zbaj" : Return "060031000800"
+            ' The load profile period of channel 2 that the MWS preparation writes too.
+            Case "zebb" : Return "60"
         End Select
         Select Case d.sFormat
-            Case "ZCB", "ZDB" : Return "001.000"
+            ' Input impulse values 0,1 (one decimal place, as the counters have), output impulse values 1.
+            Case "ZCB" : Return "000.100"
+            Case "ZDB" : Return "001.000"
             Case "L+." : Return If(sKey.StartsWith("zf"), "0001234.5", "0000000.0")
             Case "F." : Return "0.0"
             Case "15" : Return "240101120000+01"

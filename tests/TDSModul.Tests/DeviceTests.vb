@@ -327,6 +327,14 @@ Public Class DeviceTests
                            Assert.True(UiTest.WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = sForm AndAlso f.Visible AndAlso Not f.InvokeRequired)), sForm)
                            ' The form's own checks accept the device's values, so it closes.
                            Dim frm = Application.OpenForms.Cast(Of Form).First(Function(f) f.Name = sForm AndAlso Not f.InvokeRequired)
+                           If sForm = "frmEingaenge" Then
+                               ' The device's impulse value 000.100 is the item "0,1"; a tab switch changes nothing.
+                               Dim eing = DirectCast(frm, frmEingaenge)
+                               Assert.Equal("0,1", eing._cboImpulswert_1.Text)
+                               eing.SSTab1.SelectedIndex = 1
+                               eing.SSTab1.SelectedIndex = 0
+                               Assert.Equal(0, GetAnzahlAenderungen())
+                           End If
                            frm.Close()
                            Assert.True(frm.IsDisposed, String.Join(" | ", UiTest.Messages))
                        End Sub)
