@@ -12,7 +12,9 @@ Public Class ModMainUtils
     ''' <param name="mNrDEL">Index in TDS.DEL</param>
     ''' <param name="mcontrol">Steuerelement des Formulars</param>
     ''' <param name="mValue">neuer Wert</param>
-    Public Shared Sub SetNewValue(ByVal mNrDEL As Short, ByVal mcontrol As Control, ByVal mValue As String)
+    ''' <param name="bAnzeigen">True, wenn der Wert aus dem DEL angezeigt wird (gFillInFormular): nur dann wählt er
+    ''' den Eintrag einer Combobox; ein geprüfter Wert stammt aus deren eigener Auswahl</param>
+    Public Shared Sub SetNewValue(ByVal mNrDEL As Short, ByVal mcontrol As Control, ByVal mValue As String, Optional ByVal bAnzeigen As Boolean = False)
         If TypeOf mcontrol Is CheckBox Then
             Dim chkBox = CType(mcontrol, CheckBox)
             Dim checked As Boolean
@@ -36,8 +38,10 @@ Public Class ModMainUtils
             Dim iIndex As Integer = items.FindIndex(Function(it) TypeOf it Is VB6.ListBoxItem AndAlso CType(it, VB6.ListBoxItem).ItemData = CDbl(mValue))
             If iIndex < 0 Then iIndex = items.FindIndex(Function(it) it.ToString = mValue OrElse IsNumeric(ConvertDecimalSeparator(it.ToString)) AndAlso CDbl(ConvertDecimalSeparator(it.ToString)) = CDbl(ConvertDecimalSeparator(mValue)))
             If iIndex < 0 AndAlso CDbl(mValue) >= 0 AndAlso CDbl(mValue) < items.Count Then iIndex = CInt(mValue)
-            TDS.DEL(mNrDEL).ChangedValue = mValue
-            If cbo.SelectedIndex <> iIndex Then cbo.SelectedIndex = iIndex
+            ' An entry only GetArrayNumber appended (no catalogue description) is a parameter the type
+            ' does not have: it is shown but not taken as a change.
+            If TDS.DEL(mNrDEL).Description IsNot Nothing Then TDS.DEL(mNrDEL).ChangedValue = mValue
+            If bAnzeigen AndAlso cbo.SelectedIndex <> iIndex Then cbo.SelectedIndex = iIndex
         Else
             mcontrol.Text = CStr(mValue)
             TDS.DEL(mNrDEL).ChangedValue = mcontrol.Text

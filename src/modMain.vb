@@ -1481,7 +1481,7 @@ Fehler:
 
                     If TypeOf tempcontrol Is ComboBox Then
 
-                        SetNewValue(index, tempcontrol, temp)
+                        ModMainUtils.SetNewValue(index, tempcontrol, temp, True)
 
                     ElseIf TypeOf tempcontrol Is CheckBox Then
                         If temp = "" Then temp = 0

@@ -278,12 +278,18 @@ Public Class DeviceTests
                                                               End Sub
                            frm.cmdZeitfenster.PerformClick()
                            UiTest.Dialogs.Clear()
+                           ' COM2 to M-Bus, stored as 2; the form opens again with it.
+                           frm._cboProtokoll_1.SelectedIndex = 1
                            DeviceSession.Invoke(frm, "cmdWriteImpulswerte_Click", Nothing, EventArgs.Empty)
                            DeviceSession.WaitDone()
                            DeviceSession.ReadAll()
                            Assert.Equal("030032001015", GetDelValue("zbaj"))
+                           Assert.Equal("2", GetDelValue("zbbb"))
                            frm.Close()
                            Assert.True(frm.IsDisposed, String.Join(" | ", UiTest.Messages))
+                           mdi.mDfuTDS_Click(Nothing, EventArgs.Empty)
+                           DeviceSession.WaitDone()
+                           Assert.Equal("M-Bus", BraveDor.My.MyProject.Forms.frmDFU._cboProtokoll_1.Text)
                        End Sub)
         End Using
         DeviceSession.AssertNoCommandFailed()
@@ -334,12 +340,21 @@ Public Class DeviceTests
                                eing.SSTab1.SelectedIndex = 1
                                eing.SSTab1.SelectedIndex = 0
                                Assert.Equal(0, GetAnzahlAenderungen())
+                           ElseIf sForm = "frmDFU" Then
+                               ' A TDS has no COM2 protocol (zbbb): a changed APN is written and nothing is refused.
+                               Dim dfu = DirectCast(frm, frmDFU)
+                               dfu.txtGPRSAPN.Text = "apn.example"
+                               DeviceSession.Invoke(dfu, "cmdWriteImpulswerte_Click", Nothing, EventArgs.Empty)
+                               DeviceSession.WaitDone()
+                               DeviceSession.ReadAll()
+                               Assert.Equal("apn.example", GetDelValue("zbama"))
                            End If
                            frm.Close()
                            Assert.True(frm.IsDisposed, String.Join(" | ", UiTest.Messages))
                        End Sub)
         End Using
-        Assert.DoesNotContain(UiTest.Messages, Function(m) m.StartsWith("EXCEPTION") OrElse m.Contains("antwortet nicht"))
+        Assert.DoesNotContain(UiTest.Messages, Function(m) m.StartsWith("EXCEPTION"))
+        DeviceSession.AssertNoCommandFailed()
     End Sub
 
     <Fact>

@@ -24,16 +24,17 @@ Public Class RuleTests
     <Fact>
     Public Sub CheckedValueIsTakenAsChangedValueAndShownInItsControl()
         Dim i As Short = GetArrayNumber("ztest")
+        TDS.DEL(i).Description = "Test"
         UiTest.Run(Sub()
                        ' A list whose items carry ItemData is chosen by ItemData, others by position.
                        Dim cbo As New ComboBox()
                        cbo.Items.AddRange({New VB6.ListBoxItem("60 s", 60), New VB6.ListBoxItem("30 s", 30), New VB6.ListBoxItem("20 s", 20)})
-                       ModMainUtils.SetNewValue(i, cbo, "20")
+                       ModMainUtils.SetNewValue(i, cbo, "20", True)
                        Assert.Equal(2, cbo.SelectedIndex)
                        Assert.Equal("20", TDS.DEL(i).ChangedValue)
                        Dim cboPlain As New ComboBox()
                        cboPlain.Items.AddRange({"aus", "ein"})
-                       ModMainUtils.SetNewValue(i, cboPlain, "1")
+                       ModMainUtils.SetNewValue(i, cboPlain, "1", True)
                        Assert.Equal(1, cboPlain.SelectedIndex)
                        Dim chk As New CheckBox()
                        ModMainUtils.SetNewValue(i, chk, "1")
