@@ -31,17 +31,19 @@ Public Class ModMainUtils
 
             TDS.DEL(mNrDEL).ChangedValue = mValue
         ElseIf TypeOf mcontrol Is ComboBox AndAlso IsNumeric(mValue) Then
-            ' The item that carries the value as ItemData, else the one whose text it is (as a number:
-            ' "001.000" is the item "1"), else the one at that position; none where no item fits.
-            Dim cbo = CType(mcontrol, ComboBox)
-            Dim items = cbo.Items.Cast(Of Object).ToList
-            Dim iIndex As Integer = items.FindIndex(Function(it) TypeOf it Is VB6.ListBoxItem AndAlso CType(it, VB6.ListBoxItem).ItemData = CDbl(mValue))
-            If iIndex < 0 Then iIndex = items.FindIndex(Function(it) it.ToString = mValue OrElse IsNumeric(ConvertDecimalSeparator(it.ToString)) AndAlso CDbl(ConvertDecimalSeparator(it.ToString)) = CDbl(ConvertDecimalSeparator(mValue)))
-            If iIndex < 0 AndAlso CDbl(mValue) >= 0 AndAlso CDbl(mValue) < items.Count Then iIndex = CInt(mValue)
             ' An entry only GetArrayNumber appended (no catalogue description) is a parameter the type
             ' does not have: it is shown but not taken as a change.
             If TDS.DEL(mNrDEL).Description IsNot Nothing Then TDS.DEL(mNrDEL).ChangedValue = mValue
-            If bAnzeigen AndAlso cbo.SelectedIndex <> iIndex Then cbo.SelectedIndex = iIndex
+            If bAnzeigen Then
+                ' The item that carries the value as ItemData, else the one whose text it is (as a number:
+                ' "001.000" is the item "1"), else the one at that position; none where no item fits.
+                Dim cbo = CType(mcontrol, ComboBox)
+                Dim items = cbo.Items.Cast(Of Object).ToList
+                Dim iIndex As Integer = items.FindIndex(Function(it) TypeOf it Is VB6.ListBoxItem AndAlso CType(it, VB6.ListBoxItem).ItemData = CDbl(mValue))
+                If iIndex < 0 Then iIndex = items.FindIndex(Function(it) it.ToString = mValue OrElse IsNumeric(ConvertDecimalSeparator(it.ToString)) AndAlso CDbl(ConvertDecimalSeparator(it.ToString)) = CDbl(ConvertDecimalSeparator(mValue)))
+                If iIndex < 0 AndAlso CDbl(mValue) >= 0 AndAlso CDbl(mValue) < items.Count Then iIndex = CInt(mValue)
+                If cbo.SelectedIndex <> iIndex Then cbo.SelectedIndex = iIndex
+            End If
         Else
             mcontrol.Text = CStr(mValue)
             TDS.DEL(mNrDEL).ChangedValue = mcontrol.Text
