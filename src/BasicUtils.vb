@@ -336,8 +336,8 @@ Public Class ListViewUtils
         ' The position is compared while shifting, so positions outside 0 to 32 never match and
         ' return False.
         For i = 0 To 32
-            lngValue = mlngRights Mod 2
-            mlngRights = mlngRights \ 2
+            lngValue = mlngRights And 1
+            mlngRights = mlngRights >> 1
             If i = mintPos Then
                 If lngValue = 1 Then
                     Return True
@@ -385,10 +385,11 @@ Public Class RegistryUtils
         Try
             ' Returns Nothing when the subkey or the value does not exist; other errors pass to
             ' the caller.
-            Dim key = rootKey.OpenSubKey(sKey)
-            If key IsNot Nothing
-                pObj = key.GetValue(sValue)
-            End If
+            Using key = rootKey.OpenSubKey(sKey)
+                If key IsNot Nothing
+                    pObj = key.GetValue(sValue)
+                End If
+            End Using
         Catch ex As Exception
             Throw ex
         End Try
@@ -405,11 +406,12 @@ Public Class RegistryUtils
         Try
             ' Returns False only when the subkey does not exist; errors from SetValue reach the
             ' caller.
-            Dim key = rootKey.OpenSubKey(sKey)
-            If key IsNot Nothing
-                key.SetValue(sValue, pValue)
-                bReturn = True
-            End If
+            Using key = rootKey.OpenSubKey(sKey, True)
+                If key IsNot Nothing
+                    key.SetValue(sValue, pValue)
+                    bReturn = True
+                End If
+            End Using
         Catch ex As Exception
             Throw ex
         End Try
@@ -560,7 +562,7 @@ Class TimeZoneInfo
         ' wDay 1 to 4 selects the n-th weekday wDayOfWeek of the month. Weekday counts Sunday as
         ' 1, while wDayOfWeek counts Sunday as 0.
         Dim Wochentag = Weekday(DateSerial(InYear, Data.wMonth, 1))
-        d = DateSerial(InYear, Data.wMonth, Data.wDayOfWeek - Wochentag + (Data.wDay * 7) + 1)
+        d = DateSerial(InYear, Data.wMonth, ((Data.wDayOfWeek - Wochentag + 8) Mod 7) + 1 + ((Data.wDay - 1) * 7))
         T = TimeSerial(Data.wHour, Data.wMinute, Data.wSecond)
         ' The time of day is added as the fractional part of an OLE date.
         Return Date.FromOADate(d.ToOADate + T.ToOADate)
