@@ -84,6 +84,8 @@ Public Class FileUtils
             ' config.ini_yyyyMMddHHmmss.bak. Two backups within the same second overwrite each
             ' other.
             sBakFile += "_" & Now.ToString("yyyyMMddHHmmss") & ".bak"
+        ElseIf String.IsNullOrEmpty(sBakDir) Then
+            sBakFile += ".bak"
         End If
         sBakFile = IO.Path.GetFullPath(sBakFile)
         ' Copy errors are not caught here and reach the caller.
