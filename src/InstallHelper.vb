@@ -74,9 +74,10 @@ Imports Microsoft.Win32
         'Prüfen ob vorhanden und Verzeichnis in (x86) eingetragen ist
         If Not String.IsNullOrEmpty(svalue) Then
             LogPrint("vorhandene VB6-Installation gefunden: " & svalue)
-            ' The value must contain "\TDSModul.exe". Otherwise InStr yields 0, Mid gets a
-            ' negative length and throws.
-            spath = Mid(svalue, 1, InStr(svalue, "\TDSModul.exe") - 1)
+            ' The value normally contains "\TDSModul.exe" in any letter case. If it does not,
+            ' the whole value is used as the path.
+            Dim iPos As Integer = InStr(1, svalue, "\TDSModul.exe", CompareMethod.Text)
+            If iPos > 0 Then spath = Mid(svalue, 1, iPos - 1) Else spath = CStr(svalue)
             ' InStr compares binary here, so this match is case-sensitive.
             If InStr(spath, System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86)) > 0 Then
                 LogPrint("In (x86): " & spath)
