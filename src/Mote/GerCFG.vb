@@ -172,7 +172,7 @@ Public Class GerCFG
                         If UBound(zeile) >= 3 Then EKan(gerAnzahl, kanAnzahl).KurzBez = zeile(3)
                         If UBound(zeile) >= 4 Then EKan(gerAnzahl, kanAnzahl).TypNr = CShort(zeile(4))
                         'wenn 0, dann Gerätetyp aus der Gerätedefinition übernehmen:
-                        If EKan(gerAnzahl, kanAnzahl).TypNr = 0 OrElse EKan(gerAnzahl, kanAnzahl).TypNr > 4 Then
+                        If EKan(gerAnzahl, kanAnzahl).TypNr = 0 OrElse EKan(gerAnzahl, kanAnzahl).TypNr > 5 Then
                             EKan(gerAnzahl, kanAnzahl).TypNr = EGer(gerAnzahl).TypNr
                         End If
                         EGer(gerAnzahl).KanAnzahl = kanAnzahl 'Kanalanzahl im Gerät
@@ -199,8 +199,9 @@ Public Class GerCFG
         ' Returning here keeps the normal path out of the error handler.
         Return True
 TabellenInhaltFalsch:          '31.01.2013
-        ' Both buttons return False, and only OK closes the file.
+        ' Both buttons return False, and both close the file.
         If (MsgBox("Syntax in Datei '" & C_MoteGer_CFG & "' ist fehlerhaft", MsgBoxStyle.Critical Or MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, "Problem") = MsgBoxResult.Cancel) Then
+            FileClose(F)
             Exit Function
         End If
         FileClose(F)
