@@ -213,6 +213,7 @@ Public Class MoTeKuLi
                 ' items refreshed or removed, so new KunTab entries must be added to the view
                 ' separately, as KundenAdd does.
                 If .Items.Count = 0 Then
+                    _pItemsBackup.Clear()
                     For Each k As KundenTyp In KunTab
                         ' The device name must be contained in the filter string, ignoring case.
                         ' An empty device name is contained in every filter.
@@ -222,6 +223,7 @@ Public Class MoTeKuLi
                     Next k
 
                     .Sort()
+                    If _sTextFilter <> "" Then FilterItems(_sTextFilter)
 
                     ' Selection is restored by index, not by customer, so after sorting it can
                     ' point to another row.
@@ -238,6 +240,7 @@ Public Class MoTeKuLi
                         ' Filter aktiv und Gerät nicht gefunden: löschen
                         If _sGerFilter <> "" AndAlso Not _sGerFilter.ToLower().Contains(k.Ger.ToLower()) Then
                             .Items.RemoveAt(i)
+                            _pItemsBackup.Remove(liv)
                         Else
                             k.UpdateListViewItem(liv)
                         End If
@@ -483,10 +486,13 @@ Public Class MoTeKuLi
     End Function
 
     Public Function EditKunde() As Boolean
-        Dim FKunEdit = New FrmKunEdit()
-        ' A new FrmKunden is created for every edit with the same path, filter and limit.
-        FKunEdit.FFrmKunden = New FrmKunden(_sKundenPath, _sGerFilter, _iLizAnzahl)
-        Return FKunEdit.ShowDialog() = DialogResult.OK
+        Using FKunEdit As New FrmKunEdit()
+            ' A new FrmKunden is created for every edit with the same path, filter and limit.
+            Using fKunden As New FrmKunden(_sKundenPath, _sGerFilter, _iLizAnzahl)
+                FKunEdit.FFrmKunden = fKunden
+                Return FKunEdit.ShowDialog() = DialogResult.OK
+            End Using
+        End Using
     End Function
 
     Dim _pPrintContent As List(Of String)
@@ -617,8 +623,10 @@ Public Class MoTeKuLi
     End Sub
 
     Dim _pItemsBackup As List(Of ListViewItem) = New List(Of ListViewItem)
+    Dim _sTextFilter As String = ""
     Public Sub FilterItems(s As String)
         If _lv Is Nothing Then Return
+        _sTextFilter = s
         With _lv
             .BeginUpdate()
             Try
