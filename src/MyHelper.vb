@@ -204,13 +204,15 @@ Public Class MyHelper
     Public Shared Sub PaintOvalShape(ctrlParent As Control, colBackground As Color)
         Dim iWidth As Short = ctrlParent.Width - 2 : Dim iHeight As Short = ctrlParent.Height - 2
         Dim x As Integer = 1 : Dim y As Integer = 1
-        Dim Brush As New SolidBrush(colBackground)
-        Using g As Graphics = ctrlParent.CreateGraphics
-            g.FillEllipse(Brush, x, y, iWidth, iHeight)
+        Using Brush As New SolidBrush(colBackground)
+            Using g As Graphics = ctrlParent.CreateGraphics
+                g.FillEllipse(Brush, x, y, iWidth, iHeight)
+            End Using
         End Using
-        Dim Pen As New Pen(Color.Black, 1.5)
-        Using g As Graphics = ctrlParent.CreateGraphics
-            g.DrawEllipse(Pen, x, y, iWidth, iHeight)
+        Using Pen As New Pen(Color.Black, 1.5)
+            Using g As Graphics = ctrlParent.CreateGraphics
+                g.DrawEllipse(Pen, x, y, iWidth, iHeight)
+            End Using
         End Using
 
     End Sub
@@ -297,8 +299,8 @@ Public Class MyHelper
         rect.Inflate(-2, -2) ' Cannnot handle parameter #2 on DrawImage
 
         Dim cGradBackGround_Begin As Color = Color.White
-        ' The system brushes are solid, so the pen made from each one carries that brush's colour.
-        Dim cGradBackGround_End As Color = If(bMouseOver, New Pen(C_BtnFill_MouseMove).Color, New Pen(C_BtnFill_MouseLeave).Color)
+        ' The system brushes are solid, so each one's colour is read directly.
+        Dim cGradBackGround_End As Color = If(bMouseOver, CType(C_BtnFill_MouseMove, SolidBrush).Color, CType(C_BtnFill_MouseLeave, SolidBrush).Color)
 
         '/ FILL BAG
         'http://msdn.microsoft.com/en-us/library/system.drawing.drawing2d.lineargradientmode(v=vs.90).aspx
@@ -327,6 +329,7 @@ Public Class MyHelper
             pen3d = New Pen(If(bMouseOver, C_BtnColor_3DBorder_MouseMove, C_BtnColor_3DBorder_MouseLeave), 1.0)
         End If
         Call graphics.DrawRectangle(pen3d, rect)
+        pen3d.Dispose()
 
         '/ IMAGE
         Dim rectImage As Rectangle = rect
@@ -370,6 +373,7 @@ Public Class MyHelper
         Dim btn As Button = sender
         Cursor.Current = Cursors.Hand
         RemoveHandler btn.Paint, AddressOf BtnPaint
+        RemoveHandler btn.Paint, AddressOf BtnPaint_MouseMove
         AddHandler btn.Paint, AddressOf BtnPaint_MouseMove
     End Sub
 #End Region 'Buttonshape
