@@ -58,6 +58,14 @@ Public Class MyTCPSocket
                 If iTimeout > 0 Then
                     Dim pAsyncResult As IAsyncResult = _socket.BeginConnect(CType(_pIPEndpoint, EndPoint), Nothing, Nothing)
                     pAsyncResult.AsyncWaitHandle.WaitOne(iTimeout, False)
+                    If _socket.Connected Then
+                        _socket.EndConnect(pAsyncResult)
+                    Else
+                        _socket.Close()
+                        _socket = Nothing
+                        TraceUtils.AddTraceItem(Me.FCBTrace, String.Format("Verbindung konnte nicht mit '{0}' aufgebaut werden!", sIp), "ERROR")
+                        Return False
+                    End If
                 Else
                     _socket.Connect(CType(_pIPEndpoint, EndPoint))
                 End If
@@ -146,7 +154,10 @@ Public Class MyTCPSocket
         If _socket Is Nothing Then Return
         ' Shutdown is only attempted on a connected socket; Close runs in both cases.
         If _socket.Connected Then
-            _socket.Shutdown(SocketShutdown.Both)
+            Try
+                _socket.Shutdown(SocketShutdown.Both)
+            Catch ex As SocketException
+            End Try
         End If
         _socket.Close()
         _socket = Nothing
