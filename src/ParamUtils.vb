@@ -32,10 +32,10 @@ Public Class ParamUtils
             Case "kurz"
                 ' The day.month.year string is parsed by CDate with the current culture. Parsing
                 ' fails or swaps day and month under a culture that does not read that order.
-                dDatum = CDate(Mid(sTimestring, 5, 2) & "." & Mid(sTimestring, 3, 2) & ".20" & Mid(sTimestring, 1, 2))
+                dDatum = CDate(Mid(sTimestring, 5, 2) & "." & Mid(sTimestring, 3, 2) & ".20" & Mid(sTimestring, 1, 2) & " " & Mid(sTimestring, 7, 2) & ":" & Mid(sTimestring, 9, 2) & ":" & Mid(sTimestring, 11, 2))
 
-                ' The time is midnight here, so a positive offset under 24 hours keeps the date. A
-                ' negative offset moves it back one day.
+                ' The offset is added to the full time of the stamp, so the date matches the
+                ' long mode and may move forward or back one day.
                 dDatum = DateAdd("h", CInt(sDiffUhr), dDatum)
                 Return FormatDateTime(CDate(CStr(dDatum)), DateFormat.ShortDate)
             Case "lang"
