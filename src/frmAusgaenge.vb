@@ -190,7 +190,7 @@ Friend Class frmAusgaenge
     Private Sub SSTab_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SSTab.SelectedIndexChanged
         ' Static keeps, across calls, the tab that was shown before the switch. The checks below
         ' run on that tab's controls.
-        Static LastSelectedTab As Short = CShort(SSTab.SelectedIndex)
+        Static LastSelectedTab As Short = 0
 
         If Loading = False Then
             ' Tabs 0 to 3 are channels 1 to 4 in the arrays, hence the +1.
