@@ -135,7 +135,7 @@ Friend Class frmBatterie
         dHelpDat = DatumAusText(sHelpDat)
         dHelpDat = DateAdd(DateInterval.Day, lHelpDay, dHelpDat)
         sHelpTime = CStr(lHelpTime) + ":" + Mid(sHelpDat, 9, 2) + ":" + Mid(sHelpDat, 11, 2)
-        txtBatChangeDat.Text = dHelpDat.ToString & "  " & sHelpTime
+        txtBatChangeDat.Text = dHelpDat.ToShortDateString & "  " & sHelpTime
 
     End Sub
 
