@@ -293,12 +293,12 @@ Partial Friend Class frmDFU
     Private Sub cboDauerverbindung_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboDauerVerbindung.SelectedIndexChanged
         Dim Mode As Short
         If cboDauerVerbindung.SelectedIndex = -1 Then
-            If FWVersion >= 2.7 Then
+            If FWVersion >= 2.71 Then
                 'Keine neue FW beim db
                 Mode = CShort(GetDelValue("ZBAMK"))
                 ' The Ethernet list has two entries, so any stored non-off mode is shown as
                 ' PushnichtUnterbrechbar instead of using the raw ZBAMK value as an index.
-                If cboSchnittstellentyp.SelectedIndex = ENUMSchnittstellentyp.Ethernet And Mode <> ENUMDauerverbindung.Ausgeschalten Then
+                If CInt(GetDelValue("ZBAC")) = ENUMSchnittstellentyp.Ethernet And Mode <> ENUMDauerverbindung.Ausgeschalten Then
                     cboDauerVerbindung.SelectedIndex = ENUMDauerverbindung.PushnichtUnterbrechbar
                 Else
                     ' Assigning SelectedIndex here raises this handler again with a real index, so
