@@ -124,7 +124,7 @@ Partial Friend Class frmDFU
 		sFehler = ""
 		' Callers reach here for text that starts with a quote or whose first part is not numeric,
 		' so unquoted host names fail here.
-		If Not sIPAdresse.EndsWith("""") Then
+		If Not sIPAdresse.StartsWith("""") Or Not sIPAdresse.EndsWith("""") Then
 			sFehler = "Die URL muss mit "" beginnen und enden!"
 		Else
 			' The minimum of 5 includes both quotes, e.g. a quoted "a.b".
@@ -256,7 +256,7 @@ Partial Friend Class frmDFU
 		Next i
 		' This restores the loaded value after the intermediate rewrites. Bits above the number of
 		' boxes stay in the text even though no box shows them.
-		txtAlarmModus.Text = Str(iAM)
+		txtAlarmModus.Text = LTrim(Str(iAM))
 	End Sub
 
 	''' <summary>
@@ -293,7 +293,7 @@ Partial Friend Class frmDFU
 			chkDurchleitModus(i).CheckState = iLoadDM Mod 2
 			iLoadDM = Int(iLoadDM / 2)
 		Next i
-		txtDurchleitModus.Text = Str(iDM)
+		txtDurchleitModus.Text = LTrim(Str(iDM))
 	End Sub
 
 	Private Sub InitControls()
