@@ -357,7 +357,7 @@ Partial Public Class frmEingaenge
             ' factor 10^-1.
             Dekadenänderung = ÄnderungImpulswertigkeit(I)
             If Dekadenänderung Then
-                buttonResult = CStr(MsgBox("Sie haben die Eingangsimpulswertigkeit von Kanal  " & I & " in der Zehnerpotenz um den Faktor 10^" & -1 * Dekadenänderung & " geändert." & vbNewLine & "Dadurch wird automatisch die Ausgangsimpulswertigkeit dieses Kanals um den gleichen Faktor geändert." & vbNewLine & "Bitte beachten Sie bei der Änderung der Ausgangsimpulswertigkeit," & vbNewLine & "dass diese nicht kleiner sein kann als die Eingangsimpulswertigkeit.", MsgBoxStyle.Critical))
+                MsgBox("Sie haben die Eingangsimpulswertigkeit von Kanal  " & I & " in der Zehnerpotenz um den Faktor 10^" & -1 * Dekadenänderung & " geändert." & vbNewLine & "Dadurch wird automatisch die Ausgangsimpulswertigkeit dieses Kanals um den gleichen Faktor geändert." & vbNewLine & "Bitte beachten Sie bei der Änderung der Ausgangsimpulswertigkeit," & vbNewLine & "dass diese nicht kleiner sein kann als die Eingangsimpulswertigkeit.", MsgBoxStyle.Critical)
             End If
         Next I
 
