@@ -292,8 +292,6 @@ Friend Class frmEinstellungen
         ' This must run before StartReadParameter so its ChangedValues are included in this write.
         msg = KMU_Gerätetypänderung(cboGeraetetyp.Text)
 
-        StartReadParameter(True)
-
         ' Switching off AGA8 limits that were on when the form opened needs confirmation.
         ' Answering No discards changes and closes, if ResetChangings allows it.
         If cbAGA8_Grenzen.CheckState = CheckState.Unchecked And bAGA8_Orig = True Then
@@ -302,8 +300,11 @@ Friend Class frmEinstellungen
                 If ResetChangings() Then
                     Me.Close()
                 End If
+                Exit Sub
             End If
         End If
+
+        StartReadParameter(True)
 
         ' Messages are routed by substring. Wording changes in KMU_Gerätetypänderung must keep
         ' "live-Brennwert", "Impulsgeber" and "AGA8-Grenzen-Erweiterung".
@@ -526,7 +527,7 @@ Friend Class frmEinstellungen
         If sender.Checked = True Then
             cbAGA8_Grenzen.Enabled = False
         Else
-            cbAGA8_Grenzen.Enabled = True
+            cbAGA8_Grenzen.Enabled = GetRechte("VALSARIX") And GetRechte("ES")
         End If
 
     End Sub
