@@ -159,14 +159,14 @@ Friend Class frmIECCom
             End If
         End If
 
-        If InStr(InString, Chr(3)) > 0 Then 'EndOfText
+        If InStr(ReceiveBuf & txtSave.Text, Chr(3)) > 0 AndAlso Len(ReceiveBuf & txtSave.Text) > InStr(ReceiveBuf & txtSave.Text, Chr(3)) Then 'EndOfText
             PollTimer.Enabled = False
             ReceiveBuf = ReceiveBuf & txtSave.Text
             If iVerbindungsart = Connections.COM Then
                 If FCom.CDHolding = False Then gCloseCOMPort()
             End If
             ' The BCC is the character after the first ETX and is checked against everything up to
-            ' and including that ETX. If it hasn't arrived yet, InBccChar is empty.
+            ' and including that ETX. This block is only entered once it has arrived.
             InBccChar = Mid(ReceiveBuf, InStr(ReceiveBuf, Chr(3)) + 1, 1)
             BucketText = Mid(ReceiveBuf, 1, InStr(ReceiveBuf, Chr(3)))
             InString = GeneriereBCC(BucketText)
