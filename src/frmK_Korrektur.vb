@@ -140,9 +140,9 @@ Partial Friend Class frmK_Korrektur
         Dim gesamt As Double = 0
         For Each txt As TextBox In txtGaskomponente
             If txt.Text = "" Then txt.Text = "0.000000"
-            ' The running total is rounded to 5 places after each addition so that binary noise
-            ' cannot break the exact match with 100. For example, 85.5 + 14.5 gives 100.00000.
-            gesamt = Math.Round(gesamt + Double.Parse(ConvertDecimalSeparator(txt.Text)), 5)
+            ' The running total is rounded to 6 places after each addition so that binary noise
+            ' cannot break the exact match with 100. For example, 85.5 + 14.5 gives 100.000000.
+            gesamt = Math.Round(gesamt + Double.Parse(ConvertDecimalSeparator(txt.Text)), 6)
         Next
         tbGasGesamt.Text = String.Format("{0:00.000000}", gesamt)
         ' The text comes from the current culture's format, so it equals "100,000000" only where

@@ -309,6 +309,13 @@ Public Class DeviceTests
                            Assert.True(frm.pnlAGA8.Visible)
                            ' zjiv 0: the standard AGA8 range, so no extended-range note.
                            Assert.False(frm.lblAGA8_Erweitert.Visible)
+                           ' The sum keeps six decimals: 33,333333 + 33,333333 + 33,333334 make 100.
+                           Dim txt = UiTest.Member(Of TextBox())(frm, "txtGaskomponente")
+                           For i = 1 To txt.Length - 1
+                               txt(i).Text = If(i > 3, "0,000000", If(i = 3, "33,333334", "33,333333"))
+                           Next
+                           DeviceSession.Invoke(frm, "BerechneSummeGaskomponenten")
+                           Assert.Equal("100,000000", frm.tbGasGesamt.Text)
                        End Sub)
         End Using
         Assert.DoesNotContain(UiTest.Messages, Function(m) m.StartsWith("EXCEPTION"))
