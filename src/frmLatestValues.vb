@@ -136,7 +136,11 @@ Friend Class frmLatestValues
 
         Dim boVisible As Boolean
 
-        boVisible = TDS.Typ <> "KM2"
+        If mdiTDSModul.mQuelleDatei.Checked Then
+            boVisible = TDS.TypParameterSatz <> "KM2"
+        Else
+            boVisible = TDS.Typ <> "KM2"
+        End If
 
         txtKundennummerVVO.Visible = boVisible
         txtTarifnummer.Visible = boVisible
