@@ -552,7 +552,7 @@ Partial Friend Class frmLogs
                     ' kann ein Problem geben, da bei Folgebuchstaben nicht abgebrochen wird
                     If (Mid(sZeile, posZiffer, 1) = ";") Then
                         Dim iTab As Short
-                        For iTab = iZahlSpalte To iZahlSpalte + 3
+                        For iTab = iZahlSpalte To iZahlSpalte + 2
                             kanal_ist.SubItems.Insert(iZahlSpalte, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, ""))
                         Next
                         iZahlSpalte += 3
@@ -763,7 +763,7 @@ Partial Friend Class frmLogs
         Next irow
 
         'neuen Tab visualisieren
-        Me.cmdSave.Enabled = Not lShape(Me.Tab1.SelectedIndex).ForeColor.Equals(System.Drawing.SystemColors.Window)
+        Me.cmdSave.Enabled = lShape(Me.Tab1.SelectedIndex).ForeColor.Equals(System.Drawing.Color.Lime) Or lShape(Me.Tab1.SelectedIndex).ForeColor.Equals(System.Drawing.Color.Red)
         Call cbTelegramme_SelectedIndexChanged(cbTelegramme, New System.EventArgs())
 
         'Gemäß der Anzeigeart den Tab visualisieren
