@@ -3,8 +3,12 @@ Option Explicit On
 Friend Class frmMWSBeenden
 	Inherits System.Windows.Forms.Form
 	
+	Private bStartLaeuft As Boolean
+	Private bAbgebrochen As Boolean
+	
 	
 	Private Sub cmdabbruch_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdabbruch.Click
+		bAbgebrochen = True
 		modMain.DeleteChangings
 		Me.Close
 	End Sub
@@ -23,6 +27,9 @@ Friend Class frmMWSBeenden
 		Dim i As Integer
 		Dim j As Integer
 		Dim bModus As Boolean = False
+		If bStartLaeuft Then Exit Sub
+		bStartLaeuft = True
+		bAbgebrochen = False
 		FilltxtGeraet_Beenden(bModus)
 		Call modMain.DeleteChangings
 		GeraeteTyp_24
@@ -31,12 +38,17 @@ Friend Class frmMWSBeenden
 		i = 1
 		Do
 			System.Windows.Forms.Application.DoEvents()
+			If bAbgebrochen Or Me.IsDisposed Then
+				bStartLaeuft = False
+				Exit Sub
+			End If
 			If i Mod 10 = 0 Then
 				tMWSEnde_Status.Text = tMWSEnde_Status.Text & "."
 			End If
 			Kernel32.Sleep(100)
 			i = i + 1
 		Loop Until bGeraetBestimmt > -1 Or i = 50
+		bStartLaeuft = False
 		' Fields are cleared and the user must press Start again.
 		If bGeraetBestimmt = -1 Then
 			bModus = False
