@@ -203,6 +203,7 @@ Friend Class frmModem
 
             End If
         End If
+        Kunden.Dispose()
 
 
     End Sub
