@@ -114,19 +114,26 @@ Friend Class frmParameter
             If rbPar.Checked Then .Filter = "Parametersatz (*.par)|*.par" Else .Filter = "Parametersatz (*.csv)|*.csv"
             .FileName = BildeDateiNamen(rbPar.Checked)
             .AutoUpgradeEnabled = False
-            ' Errors from the dialog or from SaveHardDisk are ignored until On Error GoTo 0, so
-            ' the user gets no error message from this block.
+            ' Errors from the dialog or from SaveHardDisk are caught until On Error GoTo 0; a
+            ' failed save is reported to the user and the previous file name is kept.
             On Error Resume Next
 
             Select Case .ShowDialog()
 
                 Case Windows.Forms.DialogResult.OK
+                    Dim sAltFile As String = TDSModul.sFileParameterSet
+                    Dim sAltName As String = TDSModul.sFilenameParameterSet
+                    Err.Clear()
                     TDSModul.sFileParameterSet = .FileName
                     TDSModul.sFilenameParameterSet = System.IO.Path.GetFileName(.FileName)
                     SaveHardDisk(rbPar.Checked)
+                    If Err.Number <> 0 Then
+                        TDSModul.sFileParameterSet = sAltFile
+                        TDSModul.sFilenameParameterSet = sAltName
+                        MsgBox("Datei " & .FileName & vbNewLine & "kann nicht in " & .InitialDirectory & vbNewLine & "gespeichert werden!" & vbNewLine & "(eventuell fehlen Schreibrechte)", MsgBoxStyle.Information)
+                    End If
 
                 Case Windows.Forms.DialogResult.Cancel
-                    MsgBox("Datei " & .FileName & vbNewLine & "kann nicht in " & .InitialDirectory & vbNewLine & "gespeichert werden!" & vbNewLine & "(eventuell fehlen Schreibrechte)", MsgBoxStyle.Information)
 
             End Select
             On Error GoTo 0
@@ -256,6 +263,8 @@ Friend Class frmParameter
     End Sub
 
     Private Sub lvParams_ItemSelectionChanged(sender As Object, e As ListViewItemSelectionChangedEventArgs) Handles lvParams.ItemSelectionChanged
+        If Not e.IsSelected Then Exit Sub
+
         Dim s As String = e.Item.SubItems.Item(1).Text
 
         If s = "" Then Exit Sub
