@@ -140,7 +140,7 @@ Friend Class frmSonderCommand
             End If
         Next i
         'Ist kein Item vorhanden, so item(0) auswählen
-        comboSonderCommand.SelectedIndex = 0
+        If comboSonderCommand.Items.Count > 0 Then comboSonderCommand.SelectedIndex = 0
     End Sub
 
     Sub FillInSondercommand()
