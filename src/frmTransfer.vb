@@ -5,6 +5,7 @@ Imports Microsoft.VisualBasic.Compatibility.VB6
 
 Friend Class frmTransfer
     Inherits System.Windows.Forms.Form
+    Private bBluetoothBeimLaden As Boolean
     Private Sub cboProtokoll_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboProtokoll.SelectedIndexChanged
         ' Index 0 is "variabel": the rate is set to index 1 and the box is locked. "fix" unlocks
         ' it.
@@ -27,11 +28,12 @@ Friend Class frmTransfer
         End If
     End Sub
     Private Sub chkBluetooth_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBluetooth.CheckStateChanged
-        ' The flag changes as soon as the box is ticked, before OK, and Cancel leaves it changed.
+        ' The flag changes as soon as the box is ticked, before OK; Cancel restores the value read at load.
         ' Loading the form also fires this with the stored value.
         TDSModul.Bluetooth = ((Me.chkBluetooth.CheckState = System.Windows.Forms.CheckState.Checked))
     End Sub
     Private Sub cmdTransferCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTransferCancel.Click
+        TDSModul.Bluetooth = bBluetoothBeimLaden
         Me.Close()
     End Sub
     Private Sub cmdTransferOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTransferOK.Click
@@ -79,7 +81,7 @@ Friend Class frmTransfer
             End If
             ' A stored rate found in the list overrides that preselection. A stored "300" matches
             ' nothing, so the variable protocol keeps index 1 ("4800").
-            For n As Short = 0 To Baudrate.Items.Count
+            For n As Short = 0 To Baudrate.Items.Count - 1
                 If Baudrate.Items(n).ToString = TDSModul.Baudrate.ToString Then
                     Baudrate.SelectedIndex = n
                     Exit For
@@ -122,6 +124,7 @@ Friend Class frmTransfer
         Else
             OptModemInit2.Checked = True
         End If
+        bBluetoothBeimLaden = TDSModul.Bluetooth
         If TDSModul.Bluetooth Then
             Me.chkBluetooth.CheckState = System.Windows.Forms.CheckState.Checked
         Else

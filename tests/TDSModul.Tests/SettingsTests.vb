@@ -23,6 +23,11 @@ Public Class SettingsTests
                        GetType(modMain).GetMethod("gReadIniDatei", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, Nothing)
                        Assert.True(modMain.TDSModul.Bluetooth)
                        modMain.TDSModul.Bluetooth = False
+                       ' Cancel keeps the setting the window opened with.
+                       mdi.mSchnittstellen_Click(Nothing, EventArgs.Empty)
+                       BraveDor.My.MyProject.Forms.frmTransfer.chkBluetooth.CheckState = CheckState.Checked
+                       DeviceSession.Invoke(BraveDor.My.MyProject.Forms.frmTransfer, "cmdTransferCancel_Click", Nothing, EventArgs.Empty)
+                       Assert.False(modMain.TDSModul.Bluetooth)
                    End Sub)
         Dim sIni As String = IniFileUtils.GetIniFileName("TDSModul.ini")
         Assert.Equal("9600", IniFileUtils.ReadConfigString(sIni, "Schnittstelle", "Baudrate", "", False))
