@@ -74,6 +74,7 @@ Friend Class frmZeitfenster
 
         For intIndex = 0 To 6
             If chkTag(intIndex).CheckState = System.Windows.Forms.CheckState.Unchecked Then
+                cboAuslesetag.Enabled = True
                 Exit Sub
             Else
                 cboAuslesetag.Enabled = True
