@@ -80,10 +80,14 @@ Friend Class frmZeitfenster2
             Case 1
                 sTemp = "255"
             Case 2 ' Zeitfenster
-                ' A zero duration is rejected only in window mode; Exit Sub leaves the dialog
-                ' open.
+                ' A zero duration, and 255 which is the always-on code, are rejected only in
+                ' window mode; Exit Sub leaves the dialog open.
                 If nudDauer.Value = 0 Then
                     idx = MsgBox("Bitte geben Sie die Dauer des Zeitfensters ein!", MsgBoxStyle.Information)
+                    Exit Sub
+                End If
+                If nudDauer.Value = 255 Then
+                    idx = MsgBox("Eine Dauer von 255 Minuten ist nicht möglich, bitte wählen Sie einen anderen Wert!", MsgBoxStyle.Information)
                     Exit Sub
                 End If
                 ' Duration is at most 480, so "000" always gives exactly three digits, e.g. 60
