@@ -1164,7 +1164,7 @@ Module modDb
         FillDBCommand("GeberEnde2_06", "<01>R1<02>zfab(01)<03><BCC>", 1000, "<02>zfab(<PAR_ZFAB>)<03><BCC>")
 
         'Netzstrom abschalten
-        FillDBCommand("GeberEnde12_09", "<01>B0<03><BCC>", 1000, "<LEER>")
+        FillDBCommand("GeberEnde2_09", "<01>B0<03><BCC>", 1000, "<LEER>")
 
         ' W2 command number 17: 1500 ms for the ACK, firmware V00.39, listed under LOG.
         FillDBW2Command("QUITNICHTEICHLOGBUCH", 17, "Nicht eichpflichtiges Logbuch quittieren", "Das nichteichpflichtige Logbuch wird quittiert.", "", True, False, 1500, "<06>", "", "", "", "V00.39", "LOG")
@@ -1198,7 +1198,7 @@ Module modDb
         FillDBW2Command("DELMEMORY", 7, "Speicher löschen", "Der Speicher wird gelöscht!" & vbCrLf & "Dadurch werden Lastprofil, Monatswerte, nicht eichpflichtiges Logbuch" & vbCrLf & "sowie bei geöffnetem Eichschalter zusätzlich das eichpflichtige Logbuch gelöscht." & vbCrLf & "Parameterzusatz möglich: Bestimmt die zuletzt verwendetet Ordnungsnummer (LpOnr)." & vbCrLf & "Die Ausführung dieses Befehls kann bis zu einer Minute dauern.", "", True, False, 90000, "<06><STRING>)<13><10>", "LpOnr:", "0-99999", "0", "V00.39", "DIAGNOSE")
         ' The command only waits 1500 ms for the ACK. The modem is reachable only about 2 minutes
         ' later, so the timeout covers the acknowledgement, not the modem restart.
-        FillDBW2Command("SETUPMODEM", 27, "Setup des internen Modems", "Die relevanten Parameter werden aus dem Gerät ins Modem übertragen" & vbCrLf & "Bedingungen für Erfolg: " & vbCrLf & "  Das Gerät muss extern mit Strom versorgt sein." & vbCrLf & "  Eine Antenne muss angeschlossen sein." & vbCrLf & "  Das Gerät darf nicht anderweitig beschäftigt sein." & vbCrLf & "Eine eventuell bestehende Modemverbindung zum internen Modem wird beendet." & vbCrLf & "Das Modem ist erst nach ca. 2 Minuten wieder erreichbar.", False, True, False, 1500, "<06>", "", "", "", "V00.55", "DIAGNOSE")
+        FillDBW2Command("SETUPMODEM", 27, "Setup des internen Modems", "Die relevanten Parameter werden aus dem Gerät ins Modem übertragen" & vbCrLf & "Bedingungen für Erfolg: " & vbCrLf & "  Das Gerät muss extern mit Strom versorgt sein." & vbCrLf & "  Eine Antenne muss angeschlossen sein." & vbCrLf & "  Das Gerät darf nicht anderweitig beschäftigt sein." & vbCrLf & "Eine eventuell bestehende Modemverbindung zum internen Modem wird beendet." & vbCrLf & "Das Modem ist erst nach ca. 2 Minuten wieder erreichbar.", "", True, False, 1500, "<06>", "", "", "", "V00.55", "DIAGNOSE")
         ' WARMSTART is appended a second time, now under SYSTEM with firmware V00.39. Nothing
         ' checks for an existing name, so both entries stay in TDS.W2Command.
         FillDBW2Command("WARMSTART", 2, "Warmstart", "Es wird ein Warmstart ausgeführt, dadurch wird ein Reset ausgelöst." & vbCrLf & "Dies zerstört die laufende Maximum-Messperiode." & vbCrLf & "Eine eventuell bestehende DFÜ-Verbindung wird dadurch unterbrochen.", "", True, False, 1500, "<06>", "", "", "", "V00.39", "SYSTEM")
