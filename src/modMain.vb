@@ -518,7 +518,7 @@ Module modMain
                                     If frmInit.Chk(i).CheckState = CheckState.Checked Then
                                         If frmInit.Chk(i).Tag <> "" Then
                                             CommandIndex = GetW2Index(frmInit.Chk(i).Tag)
-                                            If CSng(ConvertDecimalSeparator(Mid(TDS.W2Command(CommandIndex).sFW, 2))) >= FWVersion Then
+                                            If CSng(ConvertDecimalSeparator(Mid(TDS.W2Command(CommandIndex).sFW, 2))) > FWVersion Then
                                                 iFehlerFW = 1
                                             Else
                                                 iFehlerFW = 0
@@ -602,8 +602,11 @@ Module modMain
                     Index = Index + 1
                 Loop
         End Select
-FehleramBefehlssatz:
         TDS.NumberOfCommands = CountCommands
+        Exit Sub
+FehleramBefehlssatz:
+        MyLogging.WriteLog(Err.Description, "INFO")
+        TDS.NumberOfCommands = 0
     End Sub
 
     Private Sub gReadIniDatei()
@@ -833,11 +836,12 @@ FehleramBefehlssatz:
         End If
 
         'Verzeichnis für Eichschalterzugriff
+        temp = TDSModul.VerzeichnisParameter
         If IsValid(temp & "\Eich", "Datenverzeichnis", True) Then
             TDSModul.VerzeichnisEich = temp & "\Eich"
         Else
             'Verzeichnis bestimmen
-            TDSModul.VerzeichnisEich = DefineDirectoryPath("Verzeichnis", "Parameter", temp & "\Eich", True)
+            TDSModul.VerzeichnisEich = DefineDirectoryPath("Verzeichnis", "Eich", temp & "\Eich", True)
         End If
 
         ' Verzeichnis für Vorlagen
@@ -928,8 +932,8 @@ FehleramBefehlssatz:
             ' Verzeichnisse
             Case "DATENVERZEICHNIS" : If Not CreateAndCheckDirectory(mValue, bDateischreiben) Then GoTo Fehler 'Prüfung, ob Verzeichnis vorhanden ist, sonst Anlegung desselben.
             'Sonstige Einstellungen
-            Case "ANFRAGEWIEDERHOLUNGEN" : If CDbl(mValue) < 10 Then GoTo LOESCHEN
-            Case "WECKNULLEN" : If CDbl(mValue) < 1000 Then GoTo LOESCHEN
+            Case "ANFRAGEWIEDERHOLUNGEN" : If CDbl(mValue) < 10 Then GoTo LOESCHEN Else GoTo Fehler
+            Case "WECKNULLEN" : If CDbl(mValue) < 1000 Then GoTo LOESCHEN Else GoTo Fehler
             Case "WECKPAUSE"             ' Prüfung, ob Weckpause zwischen 0 und 2 ist.
                 a = InStr(1, mValue, ".", CompareMethod.Binary)
                 If a <> 0 Then
@@ -1023,7 +1027,7 @@ Fehler:
             ' Hilfsvariable zuweisen, um die richtige Eingabemaske zu selektieren
             Select Case UCase(TDSModul.window)
                 Case "FRMIMPULSIONVALUEAUSGANG", "FRMPARAMETER", "FRMLATESTVALUES", "FRMIMPULSIONVALUEEINGANG", "FRMEINSTELLUNGEN", "FRMDFU", "WRITEDATETIME",
-                     "FRMBATTERIE", "FRMPASSWORDS", "FRMTCVALUES", "FRMKM2GERAETE", "FRMCONVERTPAR", "GeberWechsel1", "GeberWechsel2", "FRMK_KORREKTUR"
+                     "FRMBATTERIE", "FRMPASSWORDS", "FRMTCVALUES", "FRMKM2GERAETE", "FRMCONVERTPAR", "GEBERWECHSEL1", "GEBERWECHSEL2", "FRMK_KORREKTUR"
                     ' TDSModul.window enthält den Wert und wird selektiert und durchsucht nach ungespeicherten Änderungen
                     For counter = 0 To TDS.DEL.Length - 1
                         If TDS.DEL(counter).Value <> TDS.DEL(counter).ChangedValue Then
