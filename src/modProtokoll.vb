@@ -101,11 +101,12 @@ Module modProtokoll
                         PrintLine(1, sTimeStamp & " DEBUG_IP: " & mValue2)
                     End If
             End Select
-            FileClose(1)
         Catch Ex As Exception
             ' Any failure inside the Try, not only opening the file, shows this warning.
             sResult = MsgBox("Die Datei " & sProtokollPfad & "  kann nicht zum Schreiben geöffnet werden!" & Chr(13) & Chr(10) & Chr(13) & Chr(10) &
                       "Lizenzieren Sie TDSModul im Menüpunkt 'Hilfe' | 'Über TDSModul' und prüfen Sie die Schreibrechte!", MsgBoxStyle.Exclamation)
+        Finally
+            FileClose(1)
         End Try
 
 
