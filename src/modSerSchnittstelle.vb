@@ -256,7 +256,7 @@ Module modSerSchnittstelle
 			' keeps the text after the last CR LF in temp: "ab<CR><LF>cd" has length 6, matches at
 			' i = 5 and leaves "cd".
 			If Len(SchnittAntwort) > 2 Then
-				For i = Len(SchnittAntwort) To 3 Step -1
+				For i = Len(SchnittAntwort) + 1 To 3 Step -1
 					If Mid(SchnittAntwort, i - 2, 2) = vbCrLf Then
 						p = i
 						temp = Right(SchnittAntwort, Len(SchnittAntwort) - i + 1)
@@ -819,7 +819,7 @@ Error_open3:
 			'setze FabrikNummer
 			If sAnfrage = "/?24!" Then
 				iP2 = InStr(sSchnittstellenAntwort, "0.2.(")
-				iP3 = InStr(sSchnittstellenAntwort, ";")
+				iP3 = InStr(iP2 + 1, sSchnittstellenAntwort, ";")
 				If iP2 > 0 And iP3 > 0 Then
 					TDS.Fabriknummer = Mid(sSchnittstellenAntwort, iP2 + 5, iP3 - iP2 - 5)
 				Else

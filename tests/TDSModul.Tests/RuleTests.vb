@@ -80,6 +80,9 @@ Public Class RuleTests
                        Assert.Equal("VALSARIX", TDS.Hersteller)
                        Assert.Equal("V01.20", TDS.Firmware)
                        Assert.Equal(10.2F, FWVersion, 3)
+                       ' The factory number follows "0.2.(" even where the identification line holds a ";".
+                       ErmittleGeraeteTyp("/VALSARIXDTDS-V03.50;00000001" & vbCrLf & ChrW(2) & "0.2.(12345678;TDS)" & vbCrLf, "/?24!")
+                       Assert.Equal("12345678", TDS.Fabriknummer)
                    End Sub)
     End Sub
 
