@@ -249,7 +249,7 @@ Public Class KundenTyp
                     If sFeld.Length = 1 Then
                         im = Asc(sFeld.Chars(0))
                         If im < Asc("0") OrElse im > Asc("2") Then
-                            _sCsvErr = "Syntaxfehler im Feld 'MIni'." & Environment.NewLine
+                            _sCsvErr &= "Syntaxfehler im Feld 'MIni'." & Environment.NewLine
                         End If
                         ' The digit value is stored even when flagged, so "5" gives MIni 5.
                         _iMIni = im - Asc("0")
@@ -264,12 +264,12 @@ Public Class KundenTyp
                     If sFeld.Length = 1 Then
                         ichar = Asc(sFeld.Chars(0))
                         If ichar < Asc("0") OrElse ichar >= Asc("8") Then
-                            _sCsvErr = "Syntaxfehler im Feld 'Mux'." & Environment.NewLine
+                            _sCsvErr &= "Syntaxfehler im Feld 'Mux'." & Environment.NewLine
                         End If
                         ' Mux accepts 0 to 7 and becomes Sr.
                         _iSr = ichar - Asc("0")
                     Else
-                        _sCsvErr = "Syntaxfehler im Feld 'Mux'." & Environment.NewLine
+                        _sCsvErr &= "Syntaxfehler im Feld 'Mux'." & Environment.NewLine
                     End If
                 Case 8 'Ger, Kan, Quit
                     _sGer = sFeld
@@ -277,11 +277,11 @@ Public Class KundenTyp
                     ' loop. An unknown device gives -1, so channel digits are then taken unmapped.
                     GerIdx = FGerCfg.GerNameToIndex(_sGer)
                     If GerIdx = -1 Then ' falsches Gerät
-                        _sCsvErr = "Angegebenes Gerät '" & _sGer & "' im Feld 'Ger' ist nicht bekannt." & Environment.NewLine
+                        _sCsvErr &= "Angegebenes Gerät '" & _sGer & "' im Feld 'Ger' ist nicht bekannt." & Environment.NewLine
                     End If
                 Case 9 'Ger, Kan, Quit
                     If sFeld.Length > 8 Then
-                        _sCsvErr = "Inhalt im Feld 'Kanal' ist länger als 8 Zeichen." & Environment.NewLine
+                        _sCsvErr &= "Inhalt im Feld 'Kanal' ist länger als 8 Zeichen." & Environment.NewLine
                     End If
                     ' Each character maps to one slot through KanNrToStrRev. For example "7Z" on a
                     ' TypNr 1 device sets slot 3 and slot 0. Characters are mapped even after a
@@ -289,7 +289,7 @@ Public Class KundenTyp
                     For ichar = 0 To sFeld.Length - 1
                         im = Asc(sFeld.Chars(ichar))
                         If im <> Asc("Z") AndAlso (im < Asc("1") OrElse im > Asc("7")) Then
-                            _sCsvErr = "Syntaxfehler im Feld 'Kanal'." & Environment.NewLine
+                            _sCsvErr &= "Syntaxfehler im Feld 'Kanal'." & Environment.NewLine
                         End If
                         sChar = sFeld.Chars(ichar)
                         im = KanNrToStrRev(GerIdx, sChar)
