@@ -6,11 +6,10 @@ Partial Public Class frmEingaenge
 	Inherits System.Windows.Forms.Form
 	
     Private Sub SSTab1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SSTab1.SelectedIndexChanged
-        ' A Static initializer runs only on the first call, and by then SelectedIndex already
-        ' holds the new tab. So the first switch checks the tab just opened. After that, the
-        ' assignment at the end keeps this value on the tab being left, and those are the fields
-        ' checked below.
-        Static lTabIndex As Short = SSTab1.SelectedIndex
+        ' A Static initializer runs only on the first call, when SelectedIndex already holds the
+        ' new tab, so it starts from the tab the form opened on. After that, the assignment at the
+        ' end keeps this value on the tab being left, and those are the fields checked below.
+        Static lTabIndex As Short = _iTabIndex
 		Dim eventCancelled As Boolean
 		
 		' While Loading is set, the form is filling the fields itself, so the checks are skipped.
