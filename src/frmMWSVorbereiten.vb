@@ -1,8 +1,11 @@
 Friend Class frmMWSVorbereiten
 	Inherits System.Windows.Forms.Form
 
-	Private Sub cmdabbruch_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdabbruch.Click
+	Private bStartLaeuft As Boolean
+	Private bAbgebrochen As Boolean
 
+	Private Sub cmdabbruch_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdabbruch.Click
+		bAbgebrochen = True
 		Call modMain.DeleteChangings()
 		Me.Close()
 
@@ -26,6 +29,9 @@ Friend Class frmMWSVorbereiten
         Dim dummy As MsgBoxResult
 		Dim i As Short
         Dim Fehler As Boolean = False
+        If bStartLaeuft Then Exit Sub
+        bStartLaeuft = True
+        bAbgebrochen = False
 		' Clears the display and sets the TC2 command set before every start.
 		Call cmdRead_Click(cmdRead, New System.EventArgs())
 
@@ -39,6 +45,10 @@ Friend Class frmMWSVorbereiten
             ' Polls for about 4.9 s: i runs from 1 to 50 with a 100 ms sleep per pass, and
             ' DoEvents keeps the form responding meanwhile.
             Application.DoEvents()
+            If bAbgebrochen Or Me.IsDisposed Then
+                bStartLaeuft = False
+                Exit Sub
+            End If
             ' One dot is added every 10 passes, so at most four dots appear.
             If i Mod 10 = 0 Then
                 tMWSVorber_Status.Text = tMWSVorber_Status.Text & "."
@@ -46,6 +56,7 @@ Friend Class frmMWSVorbereiten
             Kernel32.Sleep(100)
             i = i + 1
         Loop Until bGeraetBestimmt > -1 Or i = 50
+        bStartLaeuft = False
 
         ' bGeraetBestimmt is still -1 only when the wait ran out without a detection.
         If bGeraetBestimmt = -1 Then
