@@ -77,7 +77,7 @@ Imports Microsoft.Win32
             ' The value normally contains "\TDSModul.exe" in any letter case. If it does not,
             ' the whole value is used as the path.
             Dim iPos As Integer = InStr(1, svalue, "\TDSModul.exe", CompareMethod.Text)
-            If iPos > 0 Then spath = Mid(svalue, 1, iPos - 1) Else spath = CStr(svalue)
+            If iPos > 0 Then spath = Mid(svalue, 1, iPos - 1) Else spath = svalue
             ' InStr compares binary here, so this match is case-sensitive.
             If InStr(spath, System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86)) > 0 Then
                 LogPrint("In (x86): " & spath)

@@ -26,7 +26,7 @@ Public Class TraceUtils
         Dim sOut As String = sMsg
         Dim aList() As String = New String() {"<nul>", "<soh>", "<stx>", "<etx>", "<eot>", "<enq>", "<ack>", "<bel>", "<bs>", "<tab>", "<lf>", "<vt>", "<ff>", "<cr>", "<so>", "<si>", "<dle>", "<dc1>", "<dc2>", "<dc3>", "<dc4>", "<nak>", "<syn>", "<etb>", "<can>", "<em>", "<sub>", "<esc>", "<fs>", "<gs>", "<rs>", "<us>"}
         Dim i As Short
-        For i = CShort(aList.Length - 1) To 0 Step -1
+        For i = aList.Length - 1 To 0 Step -1
             Dim s As String = aList(i)
             sOut = sOut.Replace(ChrW(i).ToString, s)
             sOut = sOut.Replace("chrW" & i.ToString, s)
