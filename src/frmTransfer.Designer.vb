@@ -671,11 +671,4 @@ Option Explicit On
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
 #End Region
-	Private Sub OptModemInit_ExclusiveCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OptModemInit1.CheckedChanged, OptModemInit2.CheckedChanged
-		If sender Is Me.OptModemInit1 AndAlso Me.OptModemInit1.Checked Then
-			Me.OptModemInit2.Checked = False
-		ElseIf sender Is Me.OptModemInit2 AndAlso Me.OptModemInit2.Checked Then
-			Me.OptModemInit1.Checked = False
-		End If
-	End Sub
 End Class

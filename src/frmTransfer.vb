@@ -203,4 +203,11 @@ Friend Class frmTransfer
         Next i
         a = MsgBox("Der von Ihnen früher eingestellte COM-Port wurde nicht gefunden, bitte überprüfen Sie die Einstellungen für die COM-Ports", MsgBoxStyle.Information)
     End Function
+    Private Sub OptModemInit_ExclusiveCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OptModemInit1.CheckedChanged, OptModemInit2.CheckedChanged
+        If sender Is Me.OptModemInit1 AndAlso Me.OptModemInit1.Checked Then
+            Me.OptModemInit2.Checked = False
+        ElseIf sender Is Me.OptModemInit2 AndAlso Me.OptModemInit2.Checked Then
+            Me.OptModemInit1.Checked = False
+        End If
+    End Sub
 End Class
