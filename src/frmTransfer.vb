@@ -28,7 +28,8 @@ Friend Class frmTransfer
         End If
     End Sub
     Private Sub chkBluetooth_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBluetooth.CheckStateChanged
-        ' The flag changes as soon as the box is ticked, before OK; Cancel restores the value read at load.
+        ' The flag changes as soon as the box is ticked, before OK; Cancel restores the value read
+        ' at load.
         ' Loading the form also fires this with the stored value.
         TDSModul.Bluetooth = ((Me.chkBluetooth.CheckState = System.Windows.Forms.CheckState.Checked))
     End Sub
