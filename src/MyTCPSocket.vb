@@ -58,14 +58,7 @@ Public Class MyTCPSocket
                 If iTimeout > 0 Then
                     Dim pAsyncResult As IAsyncResult = _socket.BeginConnect(CType(_pIPEndpoint, EndPoint), Nothing, Nothing)
                     pAsyncResult.AsyncWaitHandle.WaitOne(iTimeout, False)
-                    If _socket.Connected Then
-                        _socket.EndConnect(pAsyncResult)
-                    Else
-                        _socket.Close()
-                        _socket = Nothing
-                        TraceUtils.AddTraceItem(Me.FCBTrace, String.Format("Verbindung konnte nicht mit '{0}' aufgebaut werden!", sIp), "ERROR")
-                        Return False
-                    End If
+                    If _socket.Connected Then _socket.EndConnect(pAsyncResult)
                 Else
                     _socket.Connect(CType(_pIPEndpoint, EndPoint))
                 End If
@@ -75,6 +68,10 @@ Public Class MyTCPSocket
                     Return True
                 End If
                 TraceUtils.AddTraceItem(Me.FCBTrace, String.Format("Verbindung konnte nicht mit '{0}' aufgebaut werden!", sIp), "ERROR")
+                ' Only a connect with a timeout that did not succeed gets here. Its socket cannot
+                ' connect again, so the next call builds a fresh one.
+                _socket.Close()
+                _socket = Nothing
             End If
         Catch ex As Exception
             TraceUtils.AddTraceItem(Me.FCBTrace, String.Format("Fehler beim Verbindungsaufbau: '{0}", ex.ToString), "ERROR")
