@@ -159,9 +159,11 @@ Friend Class frmIECCom
             End If
         End If
 
-        If InStr(ReceiveBuf & txtSave.Text, Chr(3)) > 0 AndAlso Len(ReceiveBuf & txtSave.Text) > InStr(ReceiveBuf & txtSave.Text, Chr(3)) Then 'EndOfText
+        Dim sEmpfangen As String = ReceiveBuf & txtSave.Text
+        Dim iEtx As Integer = InStr(sEmpfangen, Chr(3))
+        If iEtx > 0 AndAlso Len(sEmpfangen) > iEtx Then 'EndOfText
             PollTimer.Enabled = False
-            ReceiveBuf = ReceiveBuf & txtSave.Text
+            ReceiveBuf = sEmpfangen
             If iVerbindungsart = Connections.COM Then
                 If FCom.CDHolding = False Then gCloseCOMPort()
             End If
