@@ -540,8 +540,8 @@ Public Class KundenTyp
     End Function
 
     Public Function IsValid(ByRef bMeld As Boolean) As Boolean
-        ' Only a number whose first four characters are spaces counts as missing.
-        If Left(TelNr, 4) = "    " Then
+        ' A number that is empty or whose first four characters are spaces counts as missing.
+        If Trim(Left(TelNr, 4)) = "" Then
             If bMeld = True Then MsgBox("Telefonnummer fehlt", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Fehler")
             Return False
         End If

@@ -39,6 +39,8 @@ Public Class CustomerListTests
                        frm.cmdNeu.PerformClick()
                        Assert.Contains(UiTest.Messages, Function(m) m.Contains("Telefonnummer fehlt"))
                        Assert.Equal(0, frm.lvKunden.Items.Count)
+                       ' So is a customer whose number is still the default blank.
+                       Assert.False((New KundenTyp() With {.Ger = "TDS"}).IsValid(False))
 
                        EnterCustomer("Stadtwerke", "127.0.0.1:5000")
                        frm.cmdNeu.PerformClick()
