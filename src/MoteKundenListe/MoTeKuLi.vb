@@ -317,9 +317,10 @@ Public Class MoTeKuLi
                         Exit Select
                     End If
                     ' With bKunNeu set, KundenAdd inserts at KunSel, or appends when KunSel is
-                    ' below zero.
+                    ' below zero. Each paste inserts its own copy, made from the customer's CSV
+                    ' line.
                     bKunNeu = True
-                    KundenAdd(_KunZwa)
+                    KundenAdd(New KundenTyp(_KunZwa.ToCsv()))
                 End If
 
             Case 24 ' cut

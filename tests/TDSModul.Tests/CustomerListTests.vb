@@ -72,6 +72,14 @@ Public Class CustomerListTests
                        Dim first As String = Names()(0)
                        DeviceSession.Invoke(frm2.FMoteKuLi, "ListColumnClick", frm2.lvKunden, New ColumnClickEventArgs(2))
                        Assert.NotEqual(first, Names()(0))
+
+                       ' Ctrl+C and Ctrl+V give an entry of its own: editing it leaves the original.
+                       frm2.lvKunden.Items.Cast(Of ListViewItem).First(Function(it) it.SubItems(2).Text = "Gasversorgung Nord").Selected = True
+                       DeviceSession.Invoke(frm2.FMoteKuLi, "ListKeyPress", frm2.lvKunden, New KeyPressEventArgs(Chr(3)))
+                       DeviceSession.Invoke(frm2.FMoteKuLi, "ListKeyPress", frm2.lvKunden, New KeyPressEventArgs(Chr(22)))
+                       EnterCustomer("Gasversorgung Ost", "127.0.0.1:5002")
+                       frm2.cmdEdit.PerformClick()
+                       Assert.Equal({"Gasversorgung Nord", "Gasversorgung Ost", "Stadtwerke Süd"}, Names().OrderBy(Function(n) n))
                        frm2.Close()
                    End Sub)
         UiTest.Dialogs.Clear()
