@@ -346,10 +346,10 @@ Module modReadParameter
         End If
         tmpStr2 = BCC \ 16
         tmpStr3 = BCC Mod 16
-        If tmpStr2 < 11 Then
+        If tmpStr2 < 10 Then
             tmpStr4 = Chr(48 + tmpStr2)
         Else
-            tmpStr4 = Chr(54 + tmpStr2)
+            tmpStr4 = Chr(55 + tmpStr2)
         End If
         If tmpStr3 < 10 Then
             GeneriereBCC2 = tmpStr4 & Chr(48 + tmpStr3)
